@@ -1,0 +1,51 @@
+Imports System.Security
+Imports System.Security.Cryptography
+
+Public Class frmAdminPassword
+    Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
+        Dim UserLabel = "Emergency"
+
+        Me.PasswordsTableAdapter.Fill(Me.ZenlerexDataSet.Passwords)
+
+        If getMD5Hash(PasswordTextBox.Text) = PasswordsDataGridView.Rows(0).Cells(2).Value Then
+            Me.DialogResult = Windows.Forms.DialogResult.Yes
+        Else
+            Me.DialogResult = Windows.Forms.DialogResult.No
+
+            InvalidPasswordLabel.Visible = True
+            PasswordTextBox.Text = ""
+
+            PasswordTextBox.Select()
+
+        End If
+    End Sub
+
+    Private Sub CancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+        Me.DialogResult = Windows.Forms.DialogResult.Cancel
+    End Sub
+
+    Function getMD5Hash(ByVal strToHash As String) As String
+        Dim md5Obj As New Security.Cryptography.MD5CryptoServiceProvider
+        Dim bytesToHash() As Byte = System.Text.Encoding.ASCII.GetBytes(strToHash)
+        bytesToHash = md5Obj.ComputeHash(bytesToHash)
+        Dim strResult As String = ""
+        For Each b As Byte In bytesToHash
+            strResult += b.ToString("x2")
+        Next
+        Return strResult
+    End Function
+
+    Private Sub frmPassword_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.PasswordsTableAdapter.Fill(Me.ZenlerexDataSet.Passwords)
+
+        PasswordTextBox.Text = ""
+        PasswordTextBox.Select()
+    End Sub
+
+    Private Sub PasswordTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasswordTextBox.TextChanged
+        If PasswordTextBox.TextLength > 0 Then
+            InvalidPasswordLabel.Visible = False
+        End If
+    End Sub
+
+End Class

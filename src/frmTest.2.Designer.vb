@@ -1,0 +1,56 @@
+Partial Class frmTest
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents txtFlushPumpSpeed As System.Windows.Forms.TextBox
+    Public WithEvents combMachines As System.Windows.Forms.ComboBox
+    Public WithEvents txtConvertData3 As System.Windows.Forms.TextBox
+    Public WithEvents Label113 As System.Windows.Forms.Label
+    Public WithEvents Label122 As System.Windows.Forms.Label
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents labFlushSpeed As System.Windows.Forms.Label
+    Public WithEvents labHighSpeed As System.Windows.Forms.Label
+    Public WithEvents labLowSpeed As System.Windows.Forms.Label
+    Public WithEvents Label16 As System.Windows.Forms.Label
+    Public WithEvents Frame2 As System.Windows.Forms.GroupBox
+    Public WithEvents timerSample As System.Windows.Forms.Timer
+    Public WithEvents Timer1 As System.Windows.Forms.Timer
+    Public WithEvents timerFlush As System.Windows.Forms.Timer
+    Public WithEvents TestAutocalBtn As System.Windows.Forms.ToolStripButton
+    Public WithEvents TestStartBtn As System.Windows.Forms.ToolStripButton
+    Public WithEvents TestStopBtn As System.Windows.Forms.ToolStripButton
+    Public WithEvents TestSaveBtn As System.Windows.Forms.ToolStripButton
+    Public WithEvents TestCancelBtn As System.Windows.Forms.ToolStripButton
+    Public WithEvents Toolbar1 As System.Windows.Forms.ToolStrip
+    Public WithEvents txtWeight As System.Windows.Forms.TextBox
+    Public WithEvents txtCO2corr As System.Windows.Forms.TextBox
+    Public WithEvents txtFlowConstant As System.Windows.Forms.TextBox
+    Public WithEvents txtO2Corr As System.Windows.Forms.TextBox
+    Public WithEvents txtLastLCCDate As System.Windows.Forms.TextBox
+    Public WithEvents chkO2Corr As System.Windows.Forms.CheckBox
+    Public WithEvents labConstant As System.Windows.Forms.Label
+    Public WithEvents Label15 As System.Windows.Forms.Label
+    Public WithEvents _Label14_2 As System.Windows.Forms.Label
+    Public WithEvents frameInfo As System.Windows.Forms.GroupBox
+    Public WithEvents txtZeroPoint As System.Windows.Forms.TextBox
+    Public WithEvents txtConvertData2 As System.Windows.Forms.TextBox
+    Public WithEvents txtConvertData1 As System.Windows.Forms.TextBox
+    Public WithEvents txtConvertData0 As System.Windows.Forms.TextBox
+    Public WithEvents txtCorrValue0 As System.Windows.Forms.TextBox
+    Public WithEvents txtCorrValue1 As System.Windows.Forms.TextBox
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Public WithEvents Label110 As System.Windows.Forms.Label
+    Public WithEvents Label30 As System.Windows.Forms.Label
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents frameRawMachineData As System.Windows.Forms.GroupBox
+    Public WithEvents txtConvertData4 As System.Windows.Forms.TextBox
+    Public WithEvents txtConvertData5 As System.Windows.Forms.TextBox
+    Public WithEvents labCO2Level As System.Windows.Forms.Label
+    Public WithEvents labO2Level As System.Windows.Forms.Label
+    Public WithEvents frameAutocalibrationInformation As System.Windows.Forms.GroupBox
+    Public WithEvents lbName As System.Windows.Forms.Label
+    Public WithEvents labWeight As System.Windows.Forms.Label
+    Public WithEvents labSaving As System.Windows.Forms.Label
+    Public WithEvents Frame1 As System.Windows.Forms.GroupBox
+End Class
