@@ -391,7 +391,7 @@ Friend Class frmClient
 
         ' The client deleted is whichever row is current in the grid.
         Dim ClientID As String = ClientDataGridView.CurrentRow.Cells("ClientClientIDCol").Value
-        Dim conString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=c:\lorlalix\zenlerex.dat"
+        Dim conString As String = My.Settings.zenlerexConnectionString
         Dim count As Integer
         Dim dialogres As Integer
 

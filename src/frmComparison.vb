@@ -83,7 +83,7 @@ Friend Class frmComparison
     End Sub
 
     Private Sub cmdPDF_Click()
-        Dim PDF As CDIntfEx.CDIntfEx = CType(Activator.CreateInstance(Type.GetTypeFromCLSID(New System.Guid("68B3426C-7559-11D3-BBE5-D53DCBD65107"))), CDIntfEx.CDIntfEx)
+        Dim PDF As CDIntfEx.CDIntfEx = CType(CreateObject("CDIntfEx.CDIntfEx"), CDIntfEx.CDIntfEx)
         Me.PrintForm1.PrintAction = System.Drawing.Printing.PrintAction.PrintToPrinter
         Try
             ' If the driver cannot start, a message is shown and nothing is printed.

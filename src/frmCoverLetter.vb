@@ -181,7 +181,7 @@ Friend Class frmCoverLetter
     Private Sub PDFToolstripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PDFToolstripButton.Click
 
         Dim r As New GUID(&H68B3426C, &H7559, &H11D3, &HBB, &HE5, &HD5, &H3D, &HCB, &HD6, &H51, &H7)
-        Dim PDF As CDIntfEx.CDIntfEx = CType(Activator.CreateInstance(System.Type.GetTypeFromCLSID(r)), CDIntfEx.CDIntfEx)
+        Dim PDF As CDIntfEx.CDIntfEx = CType(CreateObject("CDIntfEx.CDIntfEx"), CDIntfEx.CDIntfEx)
         Dim s As String
         Dim a As Integer
         s = PrintDocument1.PrinterSettings.PrinterName

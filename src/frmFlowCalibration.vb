@@ -13,6 +13,12 @@ Friend Class frmFlowCalibration
     Public CALIBRATIONTYPE As Byte
     Const RESTING As Short = 0
     Const Exercise As Short = 1
+    'Positions of the Start, Stop and Close buttons in Toolbar1
+    Enum StartCalibration
+        idToolBar_Start = 0
+        idToolBar_Stop
+        idToolBar_Exit
+    End Enum
     '
     Dim stopTesting As Boolean
     Dim fromPt As POINTAPI

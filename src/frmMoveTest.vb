@@ -7,7 +7,7 @@ Public Class frmMoveTest
         Dim ToClientId As String
 
         ToClientId = CStr(ClientDataGridView.CurrentRow.Cells.Item("MoveTestClientIDColumn").Value)
-        cnStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=c:\lorlalix\zenlerex.dat"
+        cnStr = My.Settings.zenlerexConnectionString
         Try
             cn = New OleDb.OleDbConnection(cnStr)
             cn.Open()

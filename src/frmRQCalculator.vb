@@ -56,7 +56,7 @@ Partial Friend Class frmRQCalculator
         Else
             Cancel = False
             If IsNumeric(txtRQ.Text) Then
-                TestDouble = getGlucose(Math.Round(CDbl(txtRQ.Text), 2))
+                TestDouble = modFunction.getGlucose(Math.Round(CDbl(txtRQ.Text), 2))
             End If
 
             ' A negative value from getGlucose shows ??? in both boxes.

@@ -31,7 +31,7 @@ Partial Friend Class frmResult
         If reply = vbYes Then
 
             Dim TestIDToDelete As String = TestDataGridView.CurrentRow.Cells("ResultTestIdCol").Value
-            cnstring = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=c:\lorlalix\zenlerex.dat"
+            cnstring = My.Settings.zenlerexConnectionString
 
             Try
                 Dim Connect As New OleDb.OleDbConnection(cnstring)

@@ -458,7 +458,7 @@ newreading:
             TestDataGridView.CurrentRow.Cells("ResultBVCol").Value = AvgBV
 
             'update glucose and lipids
-            GLC_PCT = Math.Round(Math.Round(getGlucose(RQ_Score), 1))
+            GLC_PCT = Math.Round(Math.Round(modFunction.getGlucose(RQ_Score), 1))
             If GLC_PCT < 0 Then
                 GLC_PCT = 0
             ElseIf GLC_PCT > 100 Then

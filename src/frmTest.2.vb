@@ -434,7 +434,7 @@ Partial Friend Class frmTest
         Toolbar1.Items("TestCancelBtn").Enabled = False
         Toolbar1.Items("TestAutocalBtn").Enabled = True
         EnableMainToolbarButtons(True)
-        TestState = TestStateEnum.CompletedSaved
+        TestState = TestStateEnum.TESTPOSTSAVE
         SetButtons(TestState)
 
     End Sub

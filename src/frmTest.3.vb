@@ -12,6 +12,7 @@ Partial Friend Class frmTest
         TESTCOMPLETED
         TESTFAILED
         TESTPOSTSAVE
+        CalibrationStopped
     End Enum
 
 	Private Sub timerFlush_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles timerFlush.Tick

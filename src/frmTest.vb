@@ -239,6 +239,7 @@ Partial Friend Class frmTest
             EnableMainToolbarButtons(False)
 
             zenlerexSerial = readDeviceSerialNumber(lngHandle)
+            FWVersion = readEepromFirmwareVersion(lngHandle)
 
             TestState = TestStateEnum.AUTOCALRUNNING
 
@@ -248,7 +249,7 @@ Partial Friend Class frmTest
 
         Else        'no machine, inform user
 
-            Dim strArrayMsgs As String() 'sting array to hold items from array list
+            Dim strArrayMsgs As String 'sting array to hold items from array list
 
             strArrayMsgs = Status("120")                          'get information from array list
             MsgBox(strArrayMsgs)                                            'display information
@@ -304,7 +305,7 @@ Partial Friend Class frmTest
     '================================================================================================
 
     Private Sub cmdDetect_Click()
-        Dim strArrayMsgs As String() 'sting array to hold items from array list
+        Dim strArrayMsgs As String 'sting array to hold items from array list
 
         If detectMachine() = True Then      'machine detected
         Else        'no machine

@@ -7,6 +7,11 @@ Imports System.Math
 Module modDeclaration
     'This module stores globals that are shared between applications. Individual modules should not store globals in their local module unless they are truely private to that module.
     Public Declare Function GetTickCount Lib "kernel32" () As Integer 'Includes time that computer has not been active, which would overflow if we used it in our application
+    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
+
+    'Licence details shown in Help > About
+    Public ExpiryDate As Date
+    Public AllowedSerialNumberList As New List(Of String)
 
     Public Const ReleaseCompanyName = "ZENLEREX" 'Default company name if compiled as release software.
     ''' <summary>
@@ -54,6 +59,7 @@ Module modDeclaration
     Public FIO2 As Double
     'Fraction of input O2 to sensor (scrubbed air, DT-725 20%)
     Public FICO2 As Double 'Fraction of input CO2 to sensor (scrubbed air, DT-725 0%)
+    Public FWVersion As String 'Firmware version of the connected Zenlerex, saved with each test
 
     'General structure for storing the 'factory' data
     Public Structure CALDATA

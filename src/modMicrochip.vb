@@ -598,7 +598,7 @@ Module modMicrochip
             fpStr &= padbin(8, eepromRead(lngHandle))
             ' The 32-bit string is split into sign (bit 1), exponent (bits 2 to 9) and fraction
             ' (bits 10 to 30). The result is rounded to five decimals to match the write.
-            eepromReadValue = Math.Round(ConvertBinToDec(Mid(fpStr, 1, 1), Mid(fpStr, 2, 8), Mid(fpStr, 10, 21)), 5)
+            eepromReadValue = Math.Round(CDbl(ConvertBinToDec(Mid(fpStr, 1, 1), Mid(fpStr, 2, 8), Mid(fpStr, 10, 21))), 5)
             Exit Function
         End If
 

@@ -1032,7 +1032,7 @@ Module modReport
 
         ' The RQ text goes straight to getGlucose, without the two-decimal rounding
         ' InsertRMRSummary applies. getGlucose then rounds RQ × 100 to a whole number itself.
-        GLUCOSE = getGlucose(zenlerex.frmResult.txtRQS.Text)
+        GLUCOSE = modFunction.getGlucose(zenlerex.frmResult.txtRQS.Text)
 
         ' Glucose is held within 0 to 100, and fat is its complement. Any RQ above 1.00 therefore
         ' shows glucose 100 and fat 0.

@@ -314,6 +314,7 @@ Partial Public Class zenlerexDataSet
             Me.columnPractitionerSummary.MaxLength = 536870910
             Me.columnQuestionaires.MaxLength = 255
             Me.columnValidation.MaxLength = 255
+            Me.columnAnthropometricData.DefaultValue = CType(false,Boolean)
             Me.columnSoftwareVersion.MaxLength = 255
             Me.columnFirmwareVersion.MaxLength = 255
             Me.columnCO2CalibMethod.MaxLength = 255

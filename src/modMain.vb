@@ -1,0 +1,10 @@
+Module modMain
+    'Called by frmSplash once the splash is showing: log in, then open the main window.
+    Public Sub Main()
+        CreateDatabaseIfMissing()
+        Do While frmPassword.ShowDialog() <> DialogResult.Yes  'Cancel ends the program inside frmPassword
+        Loop
+        frmMain.Show()
+        frmSplash.Close()
+    End Sub
+End Module

@@ -1,0 +1,54 @@
+' Stands for System.Data.OleDb.OleDbDataAdapter: the base DbDataAdapter does Fill and Update
+' through the OleDbCommands set here.
+Imports System.Data.Common
+
+Namespace Global.System.Data.OleDb
+
+    Public Class OleDbDataAdapter
+        Inherits DbDataAdapter
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(selectCommand As OleDbCommand)
+            Me.SelectCommand = selectCommand
+        End Sub
+
+        Public Shadows Property SelectCommand As OleDbCommand
+            Get
+                Return CType(MyBase.SelectCommand, OleDbCommand)
+            End Get
+            Set(value As OleDbCommand)
+                MyBase.SelectCommand = value
+            End Set
+        End Property
+
+        Public Shadows Property InsertCommand As OleDbCommand
+            Get
+                Return CType(MyBase.InsertCommand, OleDbCommand)
+            End Get
+            Set(value As OleDbCommand)
+                MyBase.InsertCommand = value
+            End Set
+        End Property
+
+        Public Shadows Property UpdateCommand As OleDbCommand
+            Get
+                Return CType(MyBase.UpdateCommand, OleDbCommand)
+            End Get
+            Set(value As OleDbCommand)
+                MyBase.UpdateCommand = value
+            End Set
+        End Property
+
+        Public Shadows Property DeleteCommand As OleDbCommand
+            Get
+                Return CType(MyBase.DeleteCommand, OleDbCommand)
+            End Get
+            Set(value As OleDbCommand)
+                MyBase.DeleteCommand = value
+            End Set
+        End Property
+    End Class
+
+End Namespace

@@ -1,0 +1,148 @@
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the program as a user starts it (My.MyApplication, splash, login) on a UI thread of its
+''' own, with a fresh data file, and drives its forms on that thread.
+''' </summary>
+Friend Module TestSupport
+    Private uiThread As Thread
+
+    ''' <summary>Points the program at a new, not yet existing data file.</summary>
+    Function NewDataFile() As String
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "zenlerex-" & Guid.NewGuid.ToString("N") & ".dat")
+        zenlerex.My.MySettings.Default("zenlerexConnectionString") = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & path
+        Return path
+    End Function
+
+    Sub StartProgram()
+        uiThread = New Thread(Sub() zenlerex.My.MyApplication.Main(New String() {}))
+        uiThread.SetApartmentState(ApartmentState.STA)
+        uiThread.IsBackground = True
+        uiThread.Start()
+    End Sub
+
+    ''' <summary>Starts the program on a fresh data file and logs in, setting the passwords on the first start.</summary>
+    Function StartAndLogIn(Optional userPassword As String = "userpass1", Optional adminPassword As String = "adminpass1") As Form
+        NewDataFile()
+        StartProgram()
+        Dim login = WaitForForm("frmPassword")
+        OnUi(login, Sub() login.Controls.Find("PasswordTextBox", True)(0).Text = "Emergency")
+        Click(login, "OKButton")
+        Answer("Password reset invoked", "OK")
+        Dim setPassword = WaitForForm("frmSetPassword")
+        OnUi(setPassword, Sub()
+                              For Each name In {"NewPassword1TextBox", "NewPassword2TextBox"}
+                                  setPassword.Controls.Find(name, True)(0).Text = userPassword
+                              Next
+                              For Each name In {"NewAdminPassword1TextBox", "NewAdminPassword2TextBox"}
+                                  setPassword.Controls.Find(name, True)(0).Text = adminPassword
+                              Next
+                          End Sub)
+        Click(setPassword, "SetPasswordOKbtn")
+        Return WaitForForm("frmMain")
+    End Function
+
+    ''' <summary>Waits for a visible form of the program by name.</summary>
+    Function WaitForForm(name As String, Optional seconds As Integer = 30) As Form
+        Dim found = WaitFor(Function() OpenForms().FirstOrDefault(Function(f) f.Name = name AndAlso f.Visible), seconds)
+        If found Is Nothing Then Throw New TimeoutException("No form " & name & "; open: " & String.Join(", ", OpenForms().Select(Function(f) f.Name & "/" & f.Text)))
+        Return found
+    End Function
+
+    ''' <summary>Waits for a message box whose text contains the given words and clicks one of its buttons; returns its text.</summary>
+    Function Answer(contains As String, button As String, Optional seconds As Integer = 30) As String
+        Dim box = WaitFor(Function() OpenForms().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso MessageText(f).Contains(contains)), seconds)
+        If box Is Nothing Then Throw New TimeoutException("No message """ & contains & """; open: " & String.Join(", ", OpenForms().Select(Function(f) f.Name & "/" & MessageText(f))))
+        Dim text = MessageText(box)
+        OnUiAsync(box, Sub() box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button).PerformClick())
+        WaitFor(Function() If(box.IsDisposed OrElse Not box.Visible, box, Nothing), seconds)
+        Return text
+    End Function
+
+    Function MessageText(f As Form) As String
+        Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If field Is Nothing Then Return f.Text
+        Return CStr(field.GetValue(f))
+    End Function
+
+    ''' <summary>Clicks a button or tool strip item of a form the way a user does, without waiting for what it opens.</summary>
+    Sub Click(f As Form, name As String)
+        OnUiAsync(f, Sub()
+                         Dim found = f.Controls.Find(name, True)
+                         If found.Length > 0 Then
+                             DirectCast(found(0), Button).PerformClick()
+                         Else
+                             FindItem(f, name).PerformClick()
+                         End If
+                     End Sub)
+    End Sub
+
+    Function FindItem(f As Form, name As String) As ToolStripItem
+        For Each strip In AllControls(f).OfType(Of ToolStrip)()
+            Dim items = strip.Items.Find(name, True)
+            If items.Length > 0 Then Return items(0)
+            For Each item As ToolStripItem In strip.Items
+                If item.Text = name Then Return item
+            Next
+        Next
+        Throw New ArgumentException("No item " & name & " on " & f.Name)
+    End Function
+
+    Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Dim list As New List(Of Control)
+        For Each c As Control In parent.Controls
+            list.Add(c)
+            list.AddRange(AllControls(c))
+        Next
+        Return list
+    End Function
+
+    Sub OnUi(f As Control, action As Action)
+        f.Invoke(action)
+    End Sub
+
+    Function OnUi(Of T)(f As Control, fn As Func(Of T)) As T
+        Return DirectCast(f.Invoke(fn), T)
+    End Function
+
+    Sub OnUiAsync(f As Control, action As Action)
+        f.BeginInvoke(action)
+    End Sub
+
+    Function OpenForms() As List(Of Form)
+        Try
+            Return Application.OpenForms.Cast(Of Form)().ToList()
+        Catch ex As InvalidOperationException
+            Return New List(Of Form)
+        End Try
+    End Function
+
+    Function WaitFor(Of T As Class)(probe As Func(Of T), seconds As Integer) As T
+        Dim until = DateTime.Now.AddSeconds(seconds)
+        Do
+            Dim result = probe()
+            If result IsNot Nothing Then Return result
+            Thread.Sleep(50)
+        Loop While DateTime.Now < until
+        Return Nothing
+    End Function
+
+    ''' <summary>Ends the program's UI thread and closes its windows.</summary>
+    Sub StopProgram()
+        Dim forms = OpenForms()
+        If forms.Count > 0 Then
+            Try
+                OnUi(forms(0), Sub()
+                                   For Each f In OpenForms()
+                                       f.Dispose()
+                                   Next
+                                   Application.ExitThread()
+                               End Sub)
+            Catch ex As Exception
+            End Try
+        End If
+        uiThread?.Join(10000)
+    End Sub
+End Module
