@@ -710,7 +710,7 @@ Partial Class frmClient
         '
         'ClientInactiveCardCheckBox
         '
-        Me.ClientInactiveCardCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ClientBindingSource, "InActiveCard", True))
+        Me.ClientInactiveCardCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ClientBindingSource, "InActiveCard", True))
         Me.ClientInactiveCardCheckBox.Location = New System.Drawing.Point(443, 178)
         Me.ClientInactiveCardCheckBox.Name = "ClientInactiveCardCheckBox"
         Me.ClientInactiveCardCheckBox.Size = New System.Drawing.Size(49, 24)

@@ -6,6 +6,11 @@ Friend Class frmClient
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         InitializeComponent()
+        ' Mono's Binding constructors drop formattingEnabled, so an empty date (a new row, or the
+        ' never-set hidden dates) throws instead of being skipped, and the client grid stays unbound.
+        For Each datePicker As DateTimePicker In New DateTimePicker() {DOBDateTimePicker, LastSavedDateTimeDateTimePicker, LastMeasuredDateDateTimePicker}
+            datePicker.DataBindings(0).FormattingEnabled = True
+        Next
         ' frmMain is the default instance, so this form always opens inside it.
         Me.MdiParent = frmMain
     End Sub
@@ -192,6 +197,9 @@ Friend Class frmClient
                 ' AddNew comes first so the new row becomes current. The field and cell
                 ' assignments below then land on it, not on the previously selected client.
                 ClientBindingSource.AddNew()
+                ' Mono's BindingSource leaves its position and the grid's current row where they were:
+                ' making the added (last) row's Surname cell current moves both onto the new row.
+                ClientDataGridView.CurrentCell = ClientDataGridView.Rows(ClientDataGridView.RowCount - 1).Cells(1)
                 'enable the cancel button and disable main buttons, then disable the new and edit tab buttons, enable the save tab button
                 ClientNewBtn.Enabled = False
                 ClientEditBtn.Enabled = False
@@ -357,9 +365,9 @@ Friend Class frmClient
 
             'Now update the dataset and database
             Try
-                ' Validate and EndEdit commit pending control edits into the data row. Without
-                ' them Update would write the old values.
-                Me.Validate()
+                ' ValidateChildren and EndEdit commit pending control edits into the data row. Without
+                ' them Update would write the old values. (Mono's Validate does nothing.)
+                Me.ValidateChildren()
                 Me.ClientBindingSource.EndEdit()
                 Me.ClientTableAdapter.Update(Me.ZenlerexDataSet)
             Catch ex As System.Exception
@@ -554,7 +562,7 @@ Friend Class frmClient
             FoundRow = -1
 
             For i = 0 To ClientDataGridView.RowCount - 1
-                If CStr(ClientDataGridView.Item("ClientClientIDCol", i).Value) = TargetClientID Then
+                If CStr(ClientDataGridView.Item("ClientClientIdCol", i).Value) = TargetClientID Then
                     FoundRow = i
                     Exit For
                 End If

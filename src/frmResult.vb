@@ -127,6 +127,8 @@ Partial Friend Class frmResult
                 ' EndEdit commits the grid's pending row edit into the DataSet; without it
                 ' UpdateAll would not write the current row's changes.
                 Me.Validate()
+                ' Mono's Validate does nothing, so the notes box still holds its text: write it to the row.
+                txtPractitionerSummary.DataBindings(0).WriteValue()
                 Me.TestBindingSource.EndEdit()
                 TableAdapterManager.UpdateAll(ZenlerexDataSet)
                 ResultSaveBtn.Enabled = False

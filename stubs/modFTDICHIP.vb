@@ -13,7 +13,8 @@
 ' linearly between rows; after the last row a hold section keeps the last row and a loop
 ' section starts again from its first row. Each start-transmission command plays the next
 ' section, wrapping to the first after the last. The file is read again when it changes, and
-' then plays from its first section.
+' then plays from its first section; another file counts as another device plugged in, so a
+' handle still open on the previous one is dropped.
 Imports System.IO
 Imports System.Runtime.CompilerServices
 
@@ -357,6 +358,12 @@ Module modFTDICHIP
                 section.Rows.Add(row)
             Next
             loaded.RemoveAll(Function(s) s.Rows.Count = 0)
+            If path <> inputPath Then
+                ' Another file is another device plugged in: the old one's handle and stream end.
+                openHandle = 0
+                mode = 0
+                rxQueue.Clear()
+            End If
             sections = loaded
             sectionCursor = -1
             inputPath = path

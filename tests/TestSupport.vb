@@ -23,9 +23,10 @@ Friend Module TestSupport
         uiThread.Start()
     End Sub
 
-    ''' <summary>Starts the program on a fresh data file and logs in, setting the passwords on the first start.</summary>
-    Function StartAndLogIn(Optional userPassword As String = "userpass1", Optional adminPassword As String = "adminpass1") As Form
+    ''' <summary>Starts the program on a fresh data file (seeded first if asked) and logs in, setting the passwords on the first start.</summary>
+    Function StartAndLogIn(Optional userPassword As String = "userpass1", Optional adminPassword As String = "adminpass1", Optional seed As Action = Nothing) As Form
         NewDataFile()
+        seed?.Invoke()
         StartProgram()
         Dim login = WaitForForm("frmPassword")
         OnUi(login, Sub() login.Controls.Find("PasswordTextBox", True)(0).Text = "Emergency")
@@ -44,10 +45,50 @@ Friend Module TestSupport
         Return WaitForForm("frmMain")
     End Function
 
+    ''' <summary>
+    ''' Saves a client and, for each test date given, a test with a resting person's breaths, through the
+    ''' program's own DataSet and adapters into the data file (made first if it does not exist yet).
+    ''' </summary>
+    Function AddClientWithTests(surname As String, ParamArray testDates As Date()) As String
+        zenlerex.modDatabase.CreateDatabaseIfMissing()
+        Dim ds As New zenlerex.zenlerexDataSet
+        Dim client = ds.Client.NewRow()
+        Dim clientId = Guid.NewGuid.ToString
+        client("ClientId") = clientId : client("SName") = surname : client("FName") = "Ann"
+        client("Gender") = 1 : client("DOB") = #3/4/1980# : client("Address1") = "1 Main St"
+        client("Country") = "15" : client("Weight") = 70.0 : client("Height") = 170.0
+        ds.Client.Rows.Add(client)
+        Dim n = 0
+        For Each testDate In testDates
+            n += 1
+            Dim test = ds.Test.NewRow()
+            test("TestId") = Guid.NewGuid.ToString : test("ClientId") = clientId : test("DateTime") = testDate
+            test("AnthropometricData") = False
+            ds.Test.Rows.Add(test)
+            For breath = 0 To 59
+                Dim m = ds.ZenleRexMeasurements.NewRow()
+                m("MeasurementId") = Guid.NewGuid.ToString : m("TestId") = test("TestId")
+                m("Time") = breath * 5.0 : m("SampledTime") = breath * 5.0
+                m("FEO2") = 16.5 + (breath Mod 3) * 0.1 : m("FECO2") = 3.9 + (breath Mod 2) * 0.1 + n * 0.1
+                m("VolEx") = 0.5 : m("RR") = 12.0 : m("VO2") = 0.25 : m("VCO2") = 0.2 + n * 0.01
+                m("RQ") = 0.8 + n * 0.04 : m("kCal") = 1500.0 + n * 100 : m("Fat") = 0.0
+                ds.ZenleRexMeasurements.Rows.Add(m)
+            Next
+        Next
+        Dim manager As New zenlerex.zenlerexDataSetTableAdapters.TableAdapterManager With {
+            .ClientTableAdapter = New zenlerex.zenlerexDataSetTableAdapters.ClientTableAdapter,
+            .TestTableAdapter = New zenlerex.zenlerexDataSetTableAdapters.TestTableAdapter,
+            .ZenleRexMeasurementsTableAdapter = New zenlerex.zenlerexDataSetTableAdapters.ZenleRexMeasurementsTableAdapter}
+        manager.UpdateAll(ds)
+        Return clientId
+    End Function
+
     ''' <summary>Waits for a visible form of the program by name.</summary>
     Function WaitForForm(name As String, Optional seconds As Integer = 30) As Form
         Dim found = WaitFor(Function() OpenForms().FirstOrDefault(Function(f) f.Name = name AndAlso f.Visible), seconds)
         If found Is Nothing Then Throw New TimeoutException("No form " & name & "; open: " & String.Join(", ", OpenForms().Select(Function(f) f.Name & "/" & f.Text)))
+        OnUi(found, Sub()
+                    End Sub) ' a form turns visible before its Load has run: wait for the UI thread to finish it
         Return found
     End Function
 
@@ -144,5 +185,17 @@ Friend Module TestSupport
             End Try
         End If
         uiThread?.Join(10000)
+    End Sub
+
+    ''' <summary>Picks an entry of the main window's menus, given by its field.</summary>
+    Sub PickMenu(main As Form, pick As Func(Of zenlerex.frmMain, ToolStripItem))
+        OnUiAsync(main, Sub() pick(DirectCast(main, zenlerex.frmMain)).PerformClick())
+    End Sub
+
+    ''' <summary>Makes a row of the client list current, as clicking it does, once the list shows it.</summary>
+    Sub SelectClientRow(clients As Form, index As Integer)
+        Dim grid = DirectCast(clients.Controls.Find("ClientDataGridView", True)(0), DataGridView)
+        If WaitFor(Function() If(OnUi(clients, Function() grid.RowCount) > index, grid, Nothing), 10) Is Nothing Then Throw New TimeoutException("The client list shows no row " & index)
+        OnUi(clients, Sub() grid.CurrentCell = grid.Rows(index).Cells(1))
     End Sub
 End Module

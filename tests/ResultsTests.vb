@@ -1,0 +1,121 @@
+Public Class ResultsTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        StopProgram()
+    End Sub
+
+    Private Function OpenResults(ByRef clientId As String) As Form
+        Dim id As String = Nothing
+        Dim main = StartAndLogIn(seed:=Sub() id = AddClientWithTests("Smith", #1/10/2026 9:00:00 AM#))
+        clientId = id
+        WaitForForm("frmClient")
+        Click(main, "MainResultsBtn")
+        Return WaitForForm("frmResult")
+    End Function
+
+    Private Function StoredTests(clientId As String) As DataRow()
+        Dim ds As New zenlerex.zenlerexDataSet
+        Call New zenlerex.zenlerexDataSetTableAdapters.TestTableAdapter().Fill(ds.Test)
+        Return ds.Test.Select("ClientId = '" & clientId & "'")
+    End Function
+
+    Private Function StoredTest(clientId As String) As DataRow
+        Return StoredTests(clientId).Single()
+    End Function
+
+    Private Function StoredMeasurementCount() As Integer
+        Dim ds As New zenlerex.zenlerexDataSet
+        Call New zenlerex.zenlerexDataSetTableAdapters.ZenleRexMeasurementsTableAdapter().Fill(ds.ZenleRexMeasurements)
+        Return ds.ZenleRexMeasurements.Count
+    End Function
+
+    Private Sub EnterAdminMode(main As Form)
+        PickMenu(main, Function(f) f.AdminModeToolStripMenuItem)
+        Dim admin = WaitForForm("frmAdminPassword")
+        OnUi(admin, Sub() admin.Controls.Find("PasswordTextBox", True)(0).Text = "adminpass1")
+        Click(admin, "OKButton")
+        WaitFor(Function() If(admin.Visible, Nothing, admin), 10)
+    End Sub
+
+    Private Sub WaitUntil(f As Form, condition As Func(Of Boolean), what As String)
+        If WaitFor(Function() If(OnUi(f, condition), f, Nothing), 20) Is Nothing Then Throw New TimeoutException(what)
+    End Sub
+
+    <Fact>
+    Public Sub ViewingATestScoresItAndStoresTheScores()
+        Dim clientId As String = Nothing
+        Dim results = OpenResults(clientId)
+        Dim lblREP = results.Controls.Find("lblREP", True)(0)
+        Assert.NotNull(WaitFor(Function() If(OnUi(results, Function() lblREP.Text).Contains("1600"), lblREP, Nothing), 20))
+
+        Dim test = StoredTest(clientId)
+        Assert.Equal(1600, CInt(test("REP")))
+        Assert.Equal(0.84, CDbl(test("RQ")), 2)
+        Assert.Equal(100.0, CDbl(test("Glucose")) + CDbl(test("Lipid")))
+        Assert.True(CDbl(test("RMR")) > 1000)
+        ' breaths in the first two minutes are not used
+        Dim ds As New zenlerex.zenlerexDataSet
+        Call New zenlerex.zenlerexDataSetTableAdapters.ZenleRexMeasurementsTableAdapter().Fill(ds.ZenleRexMeasurements)
+        Assert.All(ds.ZenleRexMeasurements.Select("Time < 120"), Sub(m) Assert.False(CBool(m("UserData"))))
+        Assert.Contains(ds.ZenleRexMeasurements.Select("Time >= 120"), Function(m) CBool(m("UserData")))
+    End Sub
+
+    <Fact>
+    Public Sub PractitionerNotesAreSavedWithTheTest()
+        Dim clientId As String = Nothing
+        Dim results = OpenResults(clientId)
+        Dim summary = results.Controls.Find("txtPractitionerSummary", True)(0)
+        Dim lblREP = results.Controls.Find("lblREP", True)(0)
+        WaitUntil(results, Function() summary.Enabled AndAlso lblREP.Text.Contains("1600"), "the test is not shown")
+        OnUi(results, Sub() summary.Text = "Eats late; retest in spring")
+        Click(results, "ResultSaveBtn")
+        WaitUntil(results, Function() Not FindItem(results, "ResultSaveBtn").Enabled, "Save stays enabled")
+        Assert.Equal("Eats late; retest in spring", StoredTest(clientId)("PractitionerSummary"))
+    End Sub
+
+    <Fact>
+    Public Sub AdminMovesATestToAnotherClientAndDeletesOne()
+        Dim fromId As String = Nothing, toId As String = Nothing
+        Dim main = StartAndLogIn(seed:=Sub()
+                                           toId = AddClientWithTests("Adams")
+                                           fromId = AddClientWithTests("Brown", #1/10/2026 9:00:00 AM#, #2/10/2026 9:00:00 AM#)
+                                       End Sub)
+        Dim clients = WaitForForm("frmClient")
+        EnterAdminMode(main)
+        Dim brownRow = OnUi(clients, Function() DirectCast(clients.Controls.Find("ClientDataGridView", True)(0), DataGridView).Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "Brown").Index)
+        SelectClientRow(clients, brownRow)
+        Click(main, "MainResultsBtn")
+        Dim results = WaitForForm("frmResult")
+        Dim testGrid = DirectCast(results.Controls.Find("TestDataGridView", True)(0), DataGridView)
+        WaitUntil(results, Function() testGrid.RowCount = 2 AndAlso results.Controls.Find("ResultMovebtn", True).Length + 1 > 0, "Brown's two tests are not listed")
+
+        ' move the current (latest) test to Adams
+        Click(results, "ResultMovebtn")
+        Dim move = WaitForForm("frmMoveTest")
+        Dim moveGrid = DirectCast(move.Controls.Find("ClientDataGridView", True)(0), DataGridView)
+        WaitUntil(move, Function() moveGrid.RowCount = 2, "the move list does not show both clients")
+        OnUiAsync(move, Sub()
+                            Dim adams = moveGrid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "Adams")
+                            moveGrid.CurrentCell = adams.Cells(0)
+                            moveGrid.GetType().GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(moveGrid, {New DataGridViewCellEventArgs(0, adams.Index)})
+                        End Sub)
+        WaitUntil(move, Function() move.Controls.Find("OK_Button", True)(0).Enabled, "OK stays disabled")
+        Click(move, "OK_Button")
+        WaitFor(Function() If(move.Visible, Nothing, move), 10)
+        Assert.Equal(#2/10/2026 9:00:00 AM#, CDate(StoredTest(toId)("DateTime")))
+        Assert.Equal(#1/10/2026 9:00:00 AM#, CDate(StoredTest(fromId)("DateTime")))
+
+        ' delete Brown's remaining test with its breaths; No keeps it
+        WaitUntil(results, Function() testGrid.RowCount = 1, "the moved test is still listed")
+        Dim before = StoredMeasurementCount()
+        Click(results, "ResultDeletebtn")
+        Answer("Are you sure?", "No")
+        Assert.Single(StoredTests(fromId))
+        Click(results, "ResultDeletebtn")
+        Answer("Are you sure?", "Yes")
+        WaitUntil(results, Function() testGrid.RowCount = 0, "the deleted test is still listed")
+        Assert.Empty(StoredTests(fromId))
+        Assert.Equal(before - 60, StoredMeasurementCount())
+    End Sub
+End Class
