@@ -5,9 +5,10 @@ Public Class ResultsTests
         StopProgram()
     End Sub
 
-    Private Function OpenResults(ByRef clientId As String) As Form
+    Private Function OpenResults(ByRef clientId As String, ParamArray testDates As Date()) As Form
         Dim id As String = Nothing
-        Dim main = StartAndLogIn(seed:=Sub() id = AddClientWithTests("Smith", #1/10/2026 9:00:00 AM#))
+        If testDates.Length = 0 Then testDates = {#1/10/2026 9:00:00 AM#}
+        Dim main = StartAndLogIn(seed:=Sub() id = AddClientWithTests("Smith", testDates))
         clientId = id
         WaitForForm("frmClient")
         Click(main, "MainResultsBtn")
@@ -117,5 +118,34 @@ Public Class ResultsTests
         WaitUntil(results, Function() testGrid.RowCount = 0, "the deleted test is still listed")
         Assert.Empty(StoredTests(fromId))
         Assert.Equal(before - 60, StoredMeasurementCount())
+    End Sub
+
+    <Fact>
+    Public Sub ExportWritesOneTestWithItsBreathsAndSeveralTestsOneLineEach()
+        Dim clientId As String = Nothing
+        Dim results = OpenResults(clientId, #12/10/2025 9:00:00 AM#, #1/10/2026 9:00:00 AM#)
+        Dim lblREP = results.Controls.Find("lblREP", True)(0)
+        WaitUntil(results, Function() lblREP.Text.Contains("1700"), "the latest test is not shown")
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "export-" & Guid.NewGuid.ToString("N") & ".csv")
+        Click(results, "ResultExportResultsBtn")
+        SaveAs(file)
+        Dim lines = WaitFor(Function() If(IO.File.Exists(file), IO.File.ReadAllLines(file), Nothing), 20)
+        Assert.Equal("Name, Ann Smith", lines(0))
+        Assert.Contains("Energy Production (REP), 1700", lines)
+        Assert.Contains("RQ Score, 0.88", lines)
+        ' a header line, then one line per breath
+        Dim header = Array.FindIndex(lines, Function(l) l.Contains("FEO2") AndAlso l.Contains("Time"))
+        Assert.True(header > 0)
+        Assert.Equal(60, lines.Skip(header + 1).Count(Function(l) l.Trim() <> ""))
+
+        Dim testGrid = DirectCast(results.Controls.Find("TestDataGridView", True)(0), DataGridView)
+        OnUi(results, Sub() testGrid.SelectAll())
+        Dim multiFile = IO.Path.Combine(IO.Path.GetTempPath(), "export-" & Guid.NewGuid.ToString("N") & ".csv")
+        Click(results, "ResultExportMultiBtn")
+        SaveAs(multiFile)
+        lines = WaitFor(Function() If(IO.File.Exists(multiFile), IO.File.ReadAllLines(multiFile), Nothing), 20)
+        Assert.Equal("Name, Ann Smith", lines(0))
+        Assert.StartsWith("DateTime,REP,RQ,", lines(2))
+        Assert.Equal(2, lines.Skip(3).Count(Function(l) l.Trim() <> ""))
     End Sub
 End Class

@@ -198,4 +198,14 @@ Friend Module TestSupport
         If WaitFor(Function() If(OnUi(clients, Function() grid.RowCount) > index, grid, Nothing), 10) Is Nothing Then Throw New TimeoutException("The client list shows no row " & index)
         OnUi(clients, Sub() grid.CurrentCell = grid.Rows(index).Cells(1))
     End Sub
+    ''' <summary>Answers the open file dialog (Mono's own form) with a file name and its accept button.</summary>
+    Sub SaveAs(path As String, Optional seconds As Integer = 30)
+        Dim dialog = WaitFor(Function() OpenForms().FirstOrDefault(Function(f) f.GetType().FullName = "System.Windows.Forms.CommonDialog+DialogForm" AndAlso f.Visible), seconds)
+        If dialog Is Nothing Then Throw New TimeoutException("No file dialog; open: " & String.Join(", ", OpenForms().Select(Function(f) f.GetType().FullName)))
+        OnUiAsync(dialog, Sub()
+                              AllControls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                              AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save" OrElse b.Text.Replace("&", "") = "Open").PerformClick()
+                          End Sub)
+        WaitFor(Function() If(dialog.IsDisposed OrElse Not dialog.Visible, dialog, Nothing), seconds)
+    End Sub
 End Module
