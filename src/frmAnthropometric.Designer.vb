@@ -108,126 +108,126 @@ Partial Class frmAnthropometric
         '
         'WeightTextBox
         '
-        Me.WeightTextBox.Location = New System.Drawing.Point(500, 88)
+        Me.WeightTextBox.Location = New System.Drawing.Point(520, 88)
         Me.WeightTextBox.Name = "WeightTextBox"
         Me.WeightTextBox.Size = New System.Drawing.Size(100, 20)
         Me.WeightTextBox.TabIndex = 0
         '
         'HeightTextBox
         '
-        Me.HeightTextBox.Location = New System.Drawing.Point(500, 112)
+        Me.HeightTextBox.Location = New System.Drawing.Point(520, 112)
         Me.HeightTextBox.Name = "HeightTextBox"
         Me.HeightTextBox.Size = New System.Drawing.Size(100, 20)
         Me.HeightTextBox.TabIndex = 1
         '
         'WaistCircumferenceTextBox
         '
-        Me.WaistCircumferenceTextBox.Location = New System.Drawing.Point(500, 136)
+        Me.WaistCircumferenceTextBox.Location = New System.Drawing.Point(520, 136)
         Me.WaistCircumferenceTextBox.Name = "WaistCircumferenceTextBox"
         Me.WaistCircumferenceTextBox.Size = New System.Drawing.Size(100, 20)
         Me.WaistCircumferenceTextBox.TabIndex = 2
         '
         'HipCircumferenceTextBox
         '
-        Me.HipCircumferenceTextBox.Location = New System.Drawing.Point(500, 160)
+        Me.HipCircumferenceTextBox.Location = New System.Drawing.Point(520, 160)
         Me.HipCircumferenceTextBox.Name = "HipCircumferenceTextBox"
         Me.HipCircumferenceTextBox.Size = New System.Drawing.Size(100, 20)
         Me.HipCircumferenceTextBox.TabIndex = 3
         '
         'NeckCircumferenceTextBox
         '
-        Me.NeckCircumferenceTextBox.Location = New System.Drawing.Point(500, 184)
+        Me.NeckCircumferenceTextBox.Location = New System.Drawing.Point(520, 184)
         Me.NeckCircumferenceTextBox.Name = "NeckCircumferenceTextBox"
         Me.NeckCircumferenceTextBox.Size = New System.Drawing.Size(100, 20)
         Me.NeckCircumferenceTextBox.TabIndex = 4
         '
         'WaistToHipRatioTextBox
         '
-        Me.WaistToHipRatioTextBox.Location = New System.Drawing.Point(500, 208)
+        Me.WaistToHipRatioTextBox.Location = New System.Drawing.Point(520, 208)
         Me.WaistToHipRatioTextBox.Name = "WaistToHipRatioTextBox"
         Me.WaistToHipRatioTextBox.Size = New System.Drawing.Size(100, 20)
         Me.WaistToHipRatioTextBox.TabIndex = 5
         '
         'LeftMidBicepTextBox
         '
-        Me.LeftMidBicepTextBox.Location = New System.Drawing.Point(500, 232)
+        Me.LeftMidBicepTextBox.Location = New System.Drawing.Point(520, 232)
         Me.LeftMidBicepTextBox.Name = "LeftMidBicepTextBox"
         Me.LeftMidBicepTextBox.Size = New System.Drawing.Size(100, 20)
         Me.LeftMidBicepTextBox.TabIndex = 6
         '
         'RightMidBicepTextBox
         '
-        Me.RightMidBicepTextBox.Location = New System.Drawing.Point(500, 256)
+        Me.RightMidBicepTextBox.Location = New System.Drawing.Point(520, 256)
         Me.RightMidBicepTextBox.Name = "RightMidBicepTextBox"
         Me.RightMidBicepTextBox.Size = New System.Drawing.Size(100, 20)
         Me.RightMidBicepTextBox.TabIndex = 7
         '
         'LeftThighTextBox
         '
-        Me.LeftThighTextBox.Location = New System.Drawing.Point(500, 280)
+        Me.LeftThighTextBox.Location = New System.Drawing.Point(520, 280)
         Me.LeftThighTextBox.Name = "LeftThighTextBox"
         Me.LeftThighTextBox.Size = New System.Drawing.Size(100, 20)
         Me.LeftThighTextBox.TabIndex = 8
         '
         'RightThighTextBox
         '
-        Me.RightThighTextBox.Location = New System.Drawing.Point(500, 304)
+        Me.RightThighTextBox.Location = New System.Drawing.Point(520, 304)
         Me.RightThighTextBox.Name = "RightThighTextBox"
         Me.RightThighTextBox.Size = New System.Drawing.Size(100, 20)
         Me.RightThighTextBox.TabIndex = 9
         '
         'BodyFatPercentTextBox
         '
-        Me.BodyFatPercentTextBox.Location = New System.Drawing.Point(500, 328)
+        Me.BodyFatPercentTextBox.Location = New System.Drawing.Point(520, 328)
         Me.BodyFatPercentTextBox.Name = "BodyFatPercentTextBox"
         Me.BodyFatPercentTextBox.Size = New System.Drawing.Size(100, 20)
         Me.BodyFatPercentTextBox.TabIndex = 10
         '
         'BodyFatTextBox
         '
-        Me.BodyFatTextBox.Location = New System.Drawing.Point(500, 352)
+        Me.BodyFatTextBox.Location = New System.Drawing.Point(520, 352)
         Me.BodyFatTextBox.Name = "BodyFatTextBox"
         Me.BodyFatTextBox.Size = New System.Drawing.Size(100, 20)
         Me.BodyFatTextBox.TabIndex = 11
         '
         'ActiveTissueMassPercentTextBox
         '
-        Me.ActiveTissueMassPercentTextBox.Location = New System.Drawing.Point(500, 376)
+        Me.ActiveTissueMassPercentTextBox.Location = New System.Drawing.Point(520, 376)
         Me.ActiveTissueMassPercentTextBox.Name = "ActiveTissueMassPercentTextBox"
         Me.ActiveTissueMassPercentTextBox.Size = New System.Drawing.Size(100, 20)
         Me.ActiveTissueMassPercentTextBox.TabIndex = 12
         '
         'ActiveTissueMassTextBox
         '
-        Me.ActiveTissueMassTextBox.Location = New System.Drawing.Point(500, 400)
+        Me.ActiveTissueMassTextBox.Location = New System.Drawing.Point(520, 400)
         Me.ActiveTissueMassTextBox.Name = "ActiveTissueMassTextBox"
         Me.ActiveTissueMassTextBox.Size = New System.Drawing.Size(100, 20)
         Me.ActiveTissueMassTextBox.TabIndex = 13
         '
         'HydrationTextBox
         '
-        Me.HydrationTextBox.Location = New System.Drawing.Point(500, 424)
+        Me.HydrationTextBox.Location = New System.Drawing.Point(520, 424)
         Me.HydrationTextBox.Name = "HydrationTextBox"
         Me.HydrationTextBox.Size = New System.Drawing.Size(100, 20)
         Me.HydrationTextBox.TabIndex = 14
         '
         'TotalBodyNumberTextBox
         '
-        Me.TotalBodyNumberTextBox.Location = New System.Drawing.Point(500, 448)
+        Me.TotalBodyNumberTextBox.Location = New System.Drawing.Point(520, 448)
         Me.TotalBodyNumberTextBox.Name = "TotalBodyNumberTextBox"
         Me.TotalBodyNumberTextBox.Size = New System.Drawing.Size(100, 20)
         Me.TotalBodyNumberTextBox.TabIndex = 15
         '
         'FastingPeriodTextBox
         '
-        Me.FastingPeriodTextBox.Location = New System.Drawing.Point(500, 472)
+        Me.FastingPeriodTextBox.Location = New System.Drawing.Point(520, 472)
         Me.FastingPeriodTextBox.Name = "FastingPeriodTextBox"
         Me.FastingPeriodTextBox.Size = New System.Drawing.Size(100, 20)
         Me.FastingPeriodTextBox.TabIndex = 16
         '
         'AnthropometricOKbtn
         '
-        Me.AnthropometricOKbtn.Location = New System.Drawing.Point(420, 512)
+        Me.AnthropometricOKbtn.Location = New System.Drawing.Point(440, 512)
         Me.AnthropometricOKbtn.Name = "AnthropometricOKbtn"
         Me.AnthropometricOKbtn.Size = New System.Drawing.Size(75, 23)
         Me.AnthropometricOKbtn.TabIndex = 17
@@ -236,7 +236,7 @@ Partial Class frmAnthropometric
         '
         'AnthropometricCancelbtn
         '
-        Me.AnthropometricCancelbtn.Location = New System.Drawing.Point(525, 512)
+        Me.AnthropometricCancelbtn.Location = New System.Drawing.Point(545, 512)
         Me.AnthropometricCancelbtn.Name = "AnthropometricCancelbtn"
         Me.AnthropometricCancelbtn.Size = New System.Drawing.Size(75, 23)
         Me.AnthropometricCancelbtn.TabIndex = 18
@@ -256,7 +256,7 @@ Partial Class frmAnthropometric
         'PreviousHeaderLabel
         '
         Me.PreviousHeaderLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PreviousHeaderLabel.Location = New System.Drawing.Point(340, 12)
+        Me.PreviousHeaderLabel.Location = New System.Drawing.Point(360, 12)
         Me.PreviousHeaderLabel.Name = "PreviousHeaderLabel"
         Me.PreviousHeaderLabel.Size = New System.Drawing.Size(140, 20)
         Me.PreviousHeaderLabel.TabIndex = 20
@@ -266,7 +266,7 @@ Partial Class frmAnthropometric
         'CurrentHeaderLabel
         '
         Me.CurrentHeaderLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CurrentHeaderLabel.Location = New System.Drawing.Point(500, 12)
+        Me.CurrentHeaderLabel.Location = New System.Drawing.Point(520, 12)
         Me.CurrentHeaderLabel.Name = "CurrentHeaderLabel"
         Me.CurrentHeaderLabel.Size = New System.Drawing.Size(140, 20)
         Me.CurrentHeaderLabel.TabIndex = 21
@@ -286,14 +286,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialDateLabel.Location = New System.Drawing.Point(180, 40)
         Me.InitialDateLabel.Name = "InitialDateLabel"
-        Me.InitialDateLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialDateLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialDateLabel.TabIndex = 23
         Me.InitialDateLabel.Text = "-"
         Me.InitialDateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousDateLabel
         '
-        Me.PreviousDateLabel.Location = New System.Drawing.Point(340, 40)
+        Me.PreviousDateLabel.Location = New System.Drawing.Point(360, 40)
         Me.PreviousDateLabel.Name = "PreviousDateLabel"
         Me.PreviousDateLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousDateLabel.TabIndex = 24
@@ -313,14 +313,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialTimeLabel.Location = New System.Drawing.Point(180, 64)
         Me.InitialTimeLabel.Name = "InitialTimeLabel"
-        Me.InitialTimeLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialTimeLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialTimeLabel.TabIndex = 26
         Me.InitialTimeLabel.Text = "-"
         Me.InitialTimeLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousTimeLabel
         '
-        Me.PreviousTimeLabel.Location = New System.Drawing.Point(340, 64)
+        Me.PreviousTimeLabel.Location = New System.Drawing.Point(360, 64)
         Me.PreviousTimeLabel.Name = "PreviousTimeLabel"
         Me.PreviousTimeLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousTimeLabel.TabIndex = 27
@@ -340,14 +340,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialWeightLabel.Location = New System.Drawing.Point(180, 88)
         Me.InitialWeightLabel.Name = "InitialWeightLabel"
-        Me.InitialWeightLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialWeightLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialWeightLabel.TabIndex = 29
         Me.InitialWeightLabel.Text = "-"
         Me.InitialWeightLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousWeightLabel
         '
-        Me.PreviousWeightLabel.Location = New System.Drawing.Point(340, 88)
+        Me.PreviousWeightLabel.Location = New System.Drawing.Point(360, 88)
         Me.PreviousWeightLabel.Name = "PreviousWeightLabel"
         Me.PreviousWeightLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousWeightLabel.TabIndex = 30
@@ -367,14 +367,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialHeightLabel.Location = New System.Drawing.Point(180, 112)
         Me.InitialHeightLabel.Name = "InitialHeightLabel"
-        Me.InitialHeightLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialHeightLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialHeightLabel.TabIndex = 32
         Me.InitialHeightLabel.Text = "-"
         Me.InitialHeightLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousHeightLabel
         '
-        Me.PreviousHeightLabel.Location = New System.Drawing.Point(340, 112)
+        Me.PreviousHeightLabel.Location = New System.Drawing.Point(360, 112)
         Me.PreviousHeightLabel.Name = "PreviousHeightLabel"
         Me.PreviousHeightLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousHeightLabel.TabIndex = 33
@@ -394,14 +394,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialWaistLabel.Location = New System.Drawing.Point(180, 136)
         Me.InitialWaistLabel.Name = "InitialWaistLabel"
-        Me.InitialWaistLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialWaistLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialWaistLabel.TabIndex = 35
         Me.InitialWaistLabel.Text = "-"
         Me.InitialWaistLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousWaistLabel
         '
-        Me.PreviousWaistLabel.Location = New System.Drawing.Point(340, 136)
+        Me.PreviousWaistLabel.Location = New System.Drawing.Point(360, 136)
         Me.PreviousWaistLabel.Name = "PreviousWaistLabel"
         Me.PreviousWaistLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousWaistLabel.TabIndex = 36
@@ -421,14 +421,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialHipLabel.Location = New System.Drawing.Point(180, 160)
         Me.InitialHipLabel.Name = "InitialHipLabel"
-        Me.InitialHipLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialHipLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialHipLabel.TabIndex = 38
         Me.InitialHipLabel.Text = "-"
         Me.InitialHipLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousHipLabel
         '
-        Me.PreviousHipLabel.Location = New System.Drawing.Point(340, 160)
+        Me.PreviousHipLabel.Location = New System.Drawing.Point(360, 160)
         Me.PreviousHipLabel.Name = "PreviousHipLabel"
         Me.PreviousHipLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousHipLabel.TabIndex = 39
@@ -448,14 +448,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialNeckLabel.Location = New System.Drawing.Point(180, 184)
         Me.InitialNeckLabel.Name = "InitialNeckLabel"
-        Me.InitialNeckLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialNeckLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialNeckLabel.TabIndex = 41
         Me.InitialNeckLabel.Text = "-"
         Me.InitialNeckLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousNeckLabel
         '
-        Me.PreviousNeckLabel.Location = New System.Drawing.Point(340, 184)
+        Me.PreviousNeckLabel.Location = New System.Drawing.Point(360, 184)
         Me.PreviousNeckLabel.Name = "PreviousNeckLabel"
         Me.PreviousNeckLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousNeckLabel.TabIndex = 42
@@ -475,14 +475,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialWaistHipRatioLabel.Location = New System.Drawing.Point(180, 208)
         Me.InitialWaistHipRatioLabel.Name = "InitialWaistHipRatioLabel"
-        Me.InitialWaistHipRatioLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialWaistHipRatioLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialWaistHipRatioLabel.TabIndex = 44
         Me.InitialWaistHipRatioLabel.Text = "-"
         Me.InitialWaistHipRatioLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousWaistHipRatioLabel
         '
-        Me.PreviousWaistHipRatioLabel.Location = New System.Drawing.Point(340, 208)
+        Me.PreviousWaistHipRatioLabel.Location = New System.Drawing.Point(360, 208)
         Me.PreviousWaistHipRatioLabel.Name = "PreviousWaistHipRatioLabel"
         Me.PreviousWaistHipRatioLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousWaistHipRatioLabel.TabIndex = 45
@@ -502,14 +502,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialLeftBicepLabel.Location = New System.Drawing.Point(180, 232)
         Me.InitialLeftBicepLabel.Name = "InitialLeftBicepLabel"
-        Me.InitialLeftBicepLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialLeftBicepLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialLeftBicepLabel.TabIndex = 47
         Me.InitialLeftBicepLabel.Text = "-"
         Me.InitialLeftBicepLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousLeftBicepLabel
         '
-        Me.PreviousLeftBicepLabel.Location = New System.Drawing.Point(340, 232)
+        Me.PreviousLeftBicepLabel.Location = New System.Drawing.Point(360, 232)
         Me.PreviousLeftBicepLabel.Name = "PreviousLeftBicepLabel"
         Me.PreviousLeftBicepLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousLeftBicepLabel.TabIndex = 48
@@ -529,14 +529,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialRightBicepLabel.Location = New System.Drawing.Point(180, 256)
         Me.InitialRightBicepLabel.Name = "InitialRightBicepLabel"
-        Me.InitialRightBicepLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialRightBicepLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialRightBicepLabel.TabIndex = 50
         Me.InitialRightBicepLabel.Text = "-"
         Me.InitialRightBicepLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousRightBicepLabel
         '
-        Me.PreviousRightBicepLabel.Location = New System.Drawing.Point(340, 256)
+        Me.PreviousRightBicepLabel.Location = New System.Drawing.Point(360, 256)
         Me.PreviousRightBicepLabel.Name = "PreviousRightBicepLabel"
         Me.PreviousRightBicepLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousRightBicepLabel.TabIndex = 51
@@ -556,14 +556,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialLeftThighLabel.Location = New System.Drawing.Point(180, 280)
         Me.InitialLeftThighLabel.Name = "InitialLeftThighLabel"
-        Me.InitialLeftThighLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialLeftThighLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialLeftThighLabel.TabIndex = 53
         Me.InitialLeftThighLabel.Text = "-"
         Me.InitialLeftThighLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousLeftThighLabel
         '
-        Me.PreviousLeftThighLabel.Location = New System.Drawing.Point(340, 280)
+        Me.PreviousLeftThighLabel.Location = New System.Drawing.Point(360, 280)
         Me.PreviousLeftThighLabel.Name = "PreviousLeftThighLabel"
         Me.PreviousLeftThighLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousLeftThighLabel.TabIndex = 54
@@ -583,14 +583,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialRightThighLabel.Location = New System.Drawing.Point(180, 304)
         Me.InitialRightThighLabel.Name = "InitialRightThighLabel"
-        Me.InitialRightThighLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialRightThighLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialRightThighLabel.TabIndex = 56
         Me.InitialRightThighLabel.Text = "-"
         Me.InitialRightThighLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousRightThighLabel
         '
-        Me.PreviousRightThighLabel.Location = New System.Drawing.Point(340, 304)
+        Me.PreviousRightThighLabel.Location = New System.Drawing.Point(360, 304)
         Me.PreviousRightThighLabel.Name = "PreviousRightThighLabel"
         Me.PreviousRightThighLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousRightThighLabel.TabIndex = 57
@@ -610,14 +610,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialBodyFatPercentLabel.Location = New System.Drawing.Point(180, 328)
         Me.InitialBodyFatPercentLabel.Name = "InitialBodyFatPercentLabel"
-        Me.InitialBodyFatPercentLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialBodyFatPercentLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialBodyFatPercentLabel.TabIndex = 59
         Me.InitialBodyFatPercentLabel.Text = "-"
         Me.InitialBodyFatPercentLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousBodyFatPercentLabel
         '
-        Me.PreviousBodyFatPercentLabel.Location = New System.Drawing.Point(340, 328)
+        Me.PreviousBodyFatPercentLabel.Location = New System.Drawing.Point(360, 328)
         Me.PreviousBodyFatPercentLabel.Name = "PreviousBodyFatPercentLabel"
         Me.PreviousBodyFatPercentLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousBodyFatPercentLabel.TabIndex = 60
@@ -637,14 +637,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialBodyFatLabel.Location = New System.Drawing.Point(180, 352)
         Me.InitialBodyFatLabel.Name = "InitialBodyFatLabel"
-        Me.InitialBodyFatLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialBodyFatLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialBodyFatLabel.TabIndex = 62
         Me.InitialBodyFatLabel.Text = "-"
         Me.InitialBodyFatLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousBodyFatLabel
         '
-        Me.PreviousBodyFatLabel.Location = New System.Drawing.Point(340, 352)
+        Me.PreviousBodyFatLabel.Location = New System.Drawing.Point(360, 352)
         Me.PreviousBodyFatLabel.Name = "PreviousBodyFatLabel"
         Me.PreviousBodyFatLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousBodyFatLabel.TabIndex = 63
@@ -664,14 +664,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialATMPercentLabel.Location = New System.Drawing.Point(180, 376)
         Me.InitialATMPercentLabel.Name = "InitialATMPercentLabel"
-        Me.InitialATMPercentLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialATMPercentLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialATMPercentLabel.TabIndex = 65
         Me.InitialATMPercentLabel.Text = "-"
         Me.InitialATMPercentLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousATMPercentLabel
         '
-        Me.PreviousATMPercentLabel.Location = New System.Drawing.Point(340, 376)
+        Me.PreviousATMPercentLabel.Location = New System.Drawing.Point(360, 376)
         Me.PreviousATMPercentLabel.Name = "PreviousATMPercentLabel"
         Me.PreviousATMPercentLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousATMPercentLabel.TabIndex = 66
@@ -691,14 +691,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialATMLabel.Location = New System.Drawing.Point(180, 400)
         Me.InitialATMLabel.Name = "InitialATMLabel"
-        Me.InitialATMLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialATMLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialATMLabel.TabIndex = 68
         Me.InitialATMLabel.Text = "-"
         Me.InitialATMLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousATMLabel
         '
-        Me.PreviousATMLabel.Location = New System.Drawing.Point(340, 400)
+        Me.PreviousATMLabel.Location = New System.Drawing.Point(360, 400)
         Me.PreviousATMLabel.Name = "PreviousATMLabel"
         Me.PreviousATMLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousATMLabel.TabIndex = 69
@@ -718,14 +718,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialHydrationLabel.Location = New System.Drawing.Point(180, 424)
         Me.InitialHydrationLabel.Name = "InitialHydrationLabel"
-        Me.InitialHydrationLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialHydrationLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialHydrationLabel.TabIndex = 71
         Me.InitialHydrationLabel.Text = "-"
         Me.InitialHydrationLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousHydrationLabel
         '
-        Me.PreviousHydrationLabel.Location = New System.Drawing.Point(340, 424)
+        Me.PreviousHydrationLabel.Location = New System.Drawing.Point(360, 424)
         Me.PreviousHydrationLabel.Name = "PreviousHydrationLabel"
         Me.PreviousHydrationLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousHydrationLabel.TabIndex = 72
@@ -745,14 +745,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialTotalBodyNumberLabel.Location = New System.Drawing.Point(180, 448)
         Me.InitialTotalBodyNumberLabel.Name = "InitialTotalBodyNumberLabel"
-        Me.InitialTotalBodyNumberLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialTotalBodyNumberLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialTotalBodyNumberLabel.TabIndex = 74
         Me.InitialTotalBodyNumberLabel.Text = "-"
         Me.InitialTotalBodyNumberLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousTotalBodyNumberLabel
         '
-        Me.PreviousTotalBodyNumberLabel.Location = New System.Drawing.Point(340, 448)
+        Me.PreviousTotalBodyNumberLabel.Location = New System.Drawing.Point(360, 448)
         Me.PreviousTotalBodyNumberLabel.Name = "PreviousTotalBodyNumberLabel"
         Me.PreviousTotalBodyNumberLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousTotalBodyNumberLabel.TabIndex = 75
@@ -772,14 +772,14 @@ Partial Class frmAnthropometric
         '
         Me.InitialFastingPeriodLabel.Location = New System.Drawing.Point(180, 472)
         Me.InitialFastingPeriodLabel.Name = "InitialFastingPeriodLabel"
-        Me.InitialFastingPeriodLabel.Size = New System.Drawing.Size(155, 20)
+        Me.InitialFastingPeriodLabel.Size = New System.Drawing.Size(175, 20)
         Me.InitialFastingPeriodLabel.TabIndex = 77
         Me.InitialFastingPeriodLabel.Text = "-"
         Me.InitialFastingPeriodLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'PreviousFastingPeriodLabel
         '
-        Me.PreviousFastingPeriodLabel.Location = New System.Drawing.Point(340, 472)
+        Me.PreviousFastingPeriodLabel.Location = New System.Drawing.Point(360, 472)
         Me.PreviousFastingPeriodLabel.Name = "PreviousFastingPeriodLabel"
         Me.PreviousFastingPeriodLabel.Size = New System.Drawing.Size(155, 20)
         Me.PreviousFastingPeriodLabel.TabIndex = 78
@@ -801,7 +801,7 @@ Partial Class frmAnthropometric
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.AnthropometricCancelbtn
-        Me.ClientSize = New System.Drawing.Size(612, 547)
+        Me.ClientSize = New System.Drawing.Size(632, 547)
         Me.Controls.Add(Me.PreviousFastingPeriodLabel)
         Me.Controls.Add(Me.InitialFastingPeriodLabel)
         Me.Controls.Add(Me.FastingPeriodLabel)

@@ -88,6 +88,9 @@ Friend Class frmClient
 
         Dim NewFilter As String
 
+        ' Mono pushes the current row to the bound controls before it fits the position to the
+        ' filtered list, so a current row beyond the new list's end would stop the grid refreshing.
+        ClientBindingSource.MoveFirst()
         If frmMain.DOBRadioButton.Checked = True Then
             'check if searching on date of birth
             ClientBindingSource.Filter = "DOB = '" & frmMain.DateTimePicker1.Value.Date.ToString("dd MMM yyyy") & "'" & clientfilterstring

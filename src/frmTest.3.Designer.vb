@@ -1421,6 +1421,7 @@ Partial Class frmTest
         '
         'TestDataGridView
         '
+        Me.TestDataGridView.AllowUserToAddRows = False
         Me.TestDataGridView.AutoGenerateColumns = False
         Me.TestDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.TestDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.TestTestIdCol, Me.TestClientIdCol, Me.TestDateTimeCol, Me.TestHeightCol, Me.TestWeightCol, Me.TestFIO2Col, Me.TestFICO2Col, Me.TestBarPressCol, Me.TestRMRCol, Me.TestFEO2Col, Me.TestFeCO2Col, Me.TestNoteCol, Me.TestRQCol, Me.TestRepCol, Me.TestBRCol, Me.TestBVCol, Me.TestLipidCol, Me.TestGlucoseCol, Me.TestMeasurementDeviceIDCol, Me.TestMeasurementCompanyIDCol, Me.TestPractitionerSummaryCol, Me.TestQuestionairesCol, Me.TestValidationCol, Me.TestSoftwareVersionCol, Me.TestFirmwareVersionCol, Me.TestFlowCalibrationConstantCol, Me.TestO2CalibrationConstantCol, Me.TestCO2ZeroPointCol, Me.TestLastCalibrationDateCol, Me.TestLastCalibrationTempCol, Me.TestLastCalibrationHumidityCol, Me.TestLastCalibrationBaroPressureCol, Me.TestSensorChamberTempCol, Me.TestSensorChamberHumidityCol})

@@ -675,6 +675,9 @@ Partial Friend Class frmTest
 
         'populate the test data with client and time/date the test was performed
         rowNewTest = TestBindingSource.AddNew
+        ' Mono's grid stays on its previous row: make the added row current, as the save writes
+        ' through TestDataGridView.CurrentRow.
+        TestDataGridView.CurrentCell = TestDataGridView.Rows(TestDataGridView.RowCount - 1).Cells("TestDateTimeCol")
 
         Try
             ' If the new row cannot be read, the handler exits before ClientId, DateTime and

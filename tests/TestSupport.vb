@@ -17,7 +17,15 @@ Friend Module TestSupport
     End Function
 
     Sub StartProgram()
-        uiThread = New Thread(Sub() zenlerex.My.MyApplication.Main(New String() {}))
+        uiThread = New Thread(Sub()
+                                  ' an error on the program's thread fails the test that caused it, not the ones after it
+                                  AddHandler Application.ThreadException, Sub(sender, e) Console.WriteLine("UI thread: " & e.Exception.ToString())
+                                  Try
+                                      zenlerex.My.MyApplication.Main(New String() {})
+                                  Catch ex As Exception
+                                      Console.WriteLine("UI thread: " & ex.ToString())
+                                  End Try
+                              End Sub)
         uiThread.SetApartmentState(ApartmentState.STA)
         uiThread.IsBackground = True
         uiThread.Start()
@@ -28,11 +36,11 @@ Friend Module TestSupport
         NewDataFile()
         seed?.Invoke()
         StartProgram()
-        Dim login = WaitForForm("frmPassword")
+        Dim login = WaitForDialog("frmPassword")
         OnUi(login, Sub() login.Controls.Find("PasswordTextBox", True)(0).Text = "Emergency")
         Click(login, "OKButton")
         Answer("Password reset invoked", "OK")
-        Dim setPassword = WaitForForm("frmSetPassword")
+        Dim setPassword = WaitForDialog("frmSetPassword")
         OnUi(setPassword, Sub()
                               For Each name In {"NewPassword1TextBox", "NewPassword2TextBox"}
                                   setPassword.Controls.Find(name, True)(0).Text = userPassword
@@ -87,8 +95,9 @@ Friend Module TestSupport
     Function WaitForForm(name As String, Optional seconds As Integer = 30) As Form
         Dim found = WaitFor(Function() OpenForms().FirstOrDefault(Function(f) f.Name = name AndAlso f.Visible), seconds)
         If found Is Nothing Then Throw New TimeoutException("No form " & name & "; open: " & String.Join(", ", OpenForms().Select(Function(f) f.Name & "/" & f.Text)))
-        OnUi(found, Sub()
-                    End Sub) ' a form turns visible before its Load has run: wait for the UI thread to finish it
+        ' under Mono a form turns visible before its Load has run (which may clear what a test types): wait for Shown
+        Dim shown = GetType(Form).GetField("shown_raised", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If shown IsNot Nothing AndAlso WaitFor(Function() If(CBool(OnUi(found, Function() shown.GetValue(found))), found, Nothing), seconds) Is Nothing Then Throw New TimeoutException(name & " was not shown")
         Return found
     End Function
 
@@ -170,20 +179,33 @@ Friend Module TestSupport
         Return Nothing
     End Function
 
-    ''' <summary>Ends the program's UI thread and closes its windows.</summary>
+    ''' <summary>
+    ''' Ends the program's UI thread and closes its windows: first lets what a test started finish,
+    ''' then ends open dialogs from the top as Cancel would, then disposes the rest.
+    ''' </summary>
     Sub StopProgram()
-        Dim forms = OpenForms()
-        If forms.Count > 0 Then
+        For round = 1 To 10
+            ' Mono keeps the splash, closed while it loads, in OpenForms: call on a live form
+            Dim forms = OpenForms().Where(Function(f) Not f.IsDisposed AndAlso f.IsHandleCreated).ToList()
+            If forms.Count = 0 OrElse uiThread Is Nothing OrElse Not uiThread.IsAlive Then Exit For
             Try
                 OnUi(forms(0), Sub()
-                                   For Each f In OpenForms()
-                                       f.Dispose()
-                                   Next
-                                   Application.ExitThread()
                                End Sub)
+                Dim dialog = OpenForms().LastOrDefault(Function(f) Not f.IsDisposed AndAlso f.Visible AndAlso f.Modal)
+                If dialog Is Nothing OrElse round = 10 Then
+                    OnUi(forms(0), Sub()
+                                       For Each f In OpenForms()
+                                           f.Dispose()
+                                       Next
+                                       Application.ExitThread()
+                                   End Sub)
+                    Exit For
+                End If
+                OnUiAsync(dialog, Sub() dialog.DialogResult = DialogResult.Cancel)
+                WaitFor(Function() If(dialog.IsDisposed OrElse Not dialog.Visible, dialog, Nothing), 5)
             Catch ex As Exception
             End Try
-        End If
+        Next
         uiThread?.Join(10000)
     End Sub
 
@@ -207,5 +229,26 @@ Friend Module TestSupport
                               AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Save" OrElse b.Text.Replace("&", "") = "Open").PerformClick()
                           End Sub)
         WaitFor(Function() If(dialog.IsDisposed OrElse Not dialog.Visible, dialog, Nothing), seconds)
+    End Sub
+
+    ''' <summary>
+    ''' Waits for a dialog to be shown with its text boxes made: under Mono a dialog is visible before
+    ''' it finishes showing, and text typed into a box before the box is made is lost.
+    ''' </summary>
+    Function WaitForDialog(name As String, Optional seconds As Integer = 30) As Form
+        Dim found = WaitForForm(name, seconds)
+        WaitUntilShown(found, seconds)
+        Return found
+    End Function
+
+    Sub WaitUntilShown(f As Form, Optional seconds As Integer = 30)
+        Dim shown = Function()
+                        Try
+                            Return f.IsHandleCreated AndAlso OnUi(f, Function() f.Visible AndAlso AllControls(f).OfType(Of TextBoxBase)().Where(Function(c) c.Visible).All(Function(c) c.IsHandleCreated))
+                        Catch ex As InvalidOperationException ' closed meanwhile: a dialog shown again gets a new window
+                            Return False
+                        End Try
+                    End Function
+        If WaitFor(Function() If(shown(), f, Nothing), seconds) Is Nothing Then Throw New TimeoutException(f.Name & " did not finish showing")
     End Sub
 End Module

@@ -131,7 +131,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 For Each p As DataPoint In s.Points
                     If p.AxisLabel <> "" Then indexed = True
                     xMin = Math.Min(xMin, p.XValue) : xMax = Math.Max(xMax, p.XValue)
-                    If Not Double.IsNaN(p.YValue) Then yMin = Math.Min(yMin, p.YValue) : yMax = Math.Max(yMax, p.YValue)
+                    If Not Double.IsNaN(p.YValues(0)) Then yMin = Math.Min(yMin, p.YValues(0)) : yMax = Math.Max(yMax, p.YValues(0))
                 Next
             Next
             If indexed Then xMin = 0.5 : xMax = pointCount + 0.5
@@ -237,7 +237,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 Dim positions As New List(Of PointF)
                 For i As Integer = 0 To s.Points.Count - 1
                     Dim p As DataPoint = s.Points(i)
-                    If Not Double.IsNaN(p.YValue) Then positions.Add(New PointF(toX(If(indexed, i + 1, p.XValue)), toY(p.YValue)))
+                    If Not Double.IsNaN(p.YValues(0)) Then positions.Add(New PointF(toX(If(indexed, i + 1, p.XValue)), toY(p.YValues(0))))
                 Next
                 g.SetClip(plot)
                 If s.ChartType = SeriesChartType.Line Then
@@ -263,11 +263,11 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                     Using brush As New SolidBrush(If(s.LabelForeColor.IsEmpty, ForeColor, s.LabelForeColor))
                         Dim n As Integer = 0
                         For i As Integer = 0 To s.Points.Count - 1
-                            If Double.IsNaN(s.Points(i).YValue) Then Continue For
+                            If Double.IsNaN(s.Points(i).YValues(0)) Then Continue For
                             Dim pos As PointF = positions(n)
                             n += 1
                             If s.ChartType = SeriesChartType.Column Then pos.X += -slot * 0.4F + (columnIndex + 0.5F) * barWidth
-                            Dim text As String = s.PointLabel(s.Points(i).YValue)
+                            Dim text As String = s.PointLabel(s.Points(i).YValues(0))
                             Dim size As SizeF = g.MeasureString(text, Font)
                             Dim state As GraphicsState = g.Save()
                             g.TranslateTransform(pos.X, pos.Y - 2)
@@ -314,22 +314,6 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Protected Overrides Sub InsertItem(ByVal index As Integer, ByVal item As T)
             item.Chart = _chart
             MyBase.InsertItem(index, item)
-            _chart.Invalidate()
-        End Sub
-
-        Protected Overrides Sub SetItem(ByVal index As Integer, ByVal item As T)
-            item.Chart = _chart
-            MyBase.SetItem(index, item)
-            _chart.Invalidate()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(ByVal index As Integer)
-            MyBase.RemoveItem(index)
-            _chart.Invalidate()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
             _chart.Invalidate()
         End Sub
     End Class

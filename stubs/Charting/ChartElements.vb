@@ -155,8 +155,8 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
     Public Class DataPoint
         Public Property XValue As Double
-        ''' <summary>NaN for an empty point (no value given).</summary>
-        Public Property YValue As Double
+        ''' <summary>One Y value; NaN for an empty point (no value given).</summary>
+        Public Property YValues As Double()
         ''' <summary>The X value when it was given as text.</summary>
         Public Property AxisLabel As String = ""
     End Class
@@ -178,7 +178,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             ElseIf xValue IsNot Nothing AndAlso Not IsDBNull(xValue) Then
                 point.XValue = Convert.ToDouble(xValue)
             End If
-            point.YValue = If(yValue Is Nothing OrElse IsDBNull(yValue), Double.NaN, Convert.ToDouble(yValue))
+            point.YValues = New Double() {If(yValue Is Nothing OrElse IsDBNull(yValue), Double.NaN, Convert.ToDouble(yValue))}
             Add(point)
             Return Count - 1
         End Function
