@@ -8,7 +8,7 @@ Friend Class frmCoverLetter
 	Public frameCompleteflag As Boolean
     Public coverletter As String
 	Public CheckState As Boolean = True
-    Public FILE_NAME As String = "C:\LorlaLix\webtext.html"
+    Public FILE_NAME As String = Path.Combine(Path.GetTempPath(), "webtext.html")
 
     ''' <summary>
     ''' Activated fires each time the window regains focus, so edit mode is ended and the report

@@ -14,6 +14,7 @@ Public Class frmPassword
                 Do While frmSetPassword.ShowDialog() <> Windows.Forms.DialogResult.Yes
                     MsgBox("You must set a password")
                 Loop
+                frmSetPassword.Dispose() 'under Mono an undisposed dialog fails in its finalizer when the program ends
                 Me.DialogResult = System.Windows.Forms.DialogResult.Yes
                 Exit Sub
             Else
