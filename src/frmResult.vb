@@ -125,10 +125,8 @@ Partial Friend Class frmResult
         Select Case Button.Text
             Case "Save"
                 ' EndEdit commits the grid's pending row edit into the DataSet; without it
-                ' UpdateAll would not write the current row's changes.
-                Me.Validate()
-                ' Mono's Validate does nothing, so the notes box still holds its text: write it to the row.
-                txtPractitionerSummary.DataBindings(0).WriteValue()
+                ' UpdateAll would not write the current row's changes. (Mono's Validate does nothing.)
+                Me.ValidateChildren()
                 Me.TestBindingSource.EndEdit()
                 TableAdapterManager.UpdateAll(ZenlerexDataSet)
                 ResultSaveBtn.Enabled = False

@@ -249,7 +249,7 @@ Partial Friend Class frmTest
 
         Else        'no machine, inform user
 
-            Dim strArrayMsgs As String 'sting array to hold items from array list
+            Dim strArrayMsgs As String 'the status message
 
             strArrayMsgs = Status("120")                          'get information from array list
             MsgBox(strArrayMsgs)                                            'display information
@@ -305,7 +305,7 @@ Partial Friend Class frmTest
     '================================================================================================
 
     Private Sub cmdDetect_Click()
-        Dim strArrayMsgs As String 'sting array to hold items from array list
+        Dim strArrayMsgs As String 'the status message
 
         If detectMachine() = True Then      'machine detected
         Else        'no machine
