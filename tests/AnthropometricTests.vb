@@ -44,12 +44,12 @@ Public Class AnthropometricTests
                          anthro.Controls("WaistCircumferenceTextBox").Text = "81"
                      End Sub)
         Click(anthro, "AnthropometricOKbtn")
-        WaitUntil(test, "TestAutocalBtn", 10)
+        WaitUntilEnabled(test, "TestAutocalBtn", 10)
 
         Click(test, "TestAutocalBtn")
-        WaitUntil(test, "TestStartBtn", 120)
+        WaitUntilEnabled(test, "TestStartBtn", 120)
         Click(test, "TestStartBtn")
-        WaitUntil(test, "TestStopBtn", 10)
+        WaitUntilEnabled(test, "TestStopBtn", 10)
         ' The first breath is complete after about 10 seconds.
         Threading.Thread.Sleep(12000)
 
@@ -60,7 +60,7 @@ Public Class AnthropometricTests
 
         Click(test, "TestStopBtn")
         Click(WaitForForm("frmAreYouSure"), "AreYouSureYesbtn")
-        WaitUntil(test, "TestSaveBtn", 60)
+        WaitUntilEnabled(test, "TestSaveBtn", 60)
         Click(test, "TestSaveBtn")
 
         Dim saved = WaitFor(Function() SavedTests(clientId).SingleOrDefault(), 30)
@@ -112,7 +112,7 @@ Public Class AnthropometricTests
         Dim main = LogInAgain()
         Click(main, "MainResultsBtn")
         Dim result = WaitForForm("frmResult")
-        WaitUntil(result, "ResultPrintPractitionerBtn", 20)
+        WaitUntilEnabled(result, "ResultPrintPractitionerBtn", 20)
 
         ' The report as Practitioner Print builds it (frmCoverLetter's Activated), with only the
         ' Anthropometric Data section ticked.
@@ -176,10 +176,4 @@ Public Class AnthropometricTests
         Call New zenlerex.zenlerexDataSetTableAdapters.TestTableAdapter().Fill(data.Test)
         Return data.Test.Rows.Cast(Of DataRow)().Where(Function(r) CStr(r("ClientId")) = clientId).ToList()
     End Function
-
-    ' Waits until a toolbar button of the form is enabled.
-    Private Sub WaitUntil(f As Form, item As String, seconds As Integer)
-        Dim ready = WaitFor(Function() If(OnUi(f, Function() FindItem(f, item).Enabled), f, Nothing), seconds)
-        Assert.True(ready IsNot Nothing, item & " never became enabled")
-    End Sub
 End Class

@@ -112,7 +112,7 @@ Public Class ClientTests
                                             AddClientWithTests("Carter")
                                         End Sub)
         Dim clients = WaitForForm("frmClient")
-        EnterAdminMode(main, clients)
+        EnterAdminMode(main)
 
         SelectRow(clients, 1)
         Click(clients, "ClientEditBtn")
@@ -145,7 +145,7 @@ Public Class ClientTests
                                             AddClientWithTests("Carter", #1/4/2020#)
                                         End Sub)
         Dim clients = WaitForForm("frmClient")
-        EnterAdminMode(main, clients)
+        EnterAdminMode(main)
 
         SelectRow(clients, 0)
         Click(clients, "ClientDeleteBtn")
@@ -208,18 +208,6 @@ Public Class ClientTests
                        Field(main, "NameFilterTextBox").Text = text
                    End Sub)
         Click(main, "txtSearch")
-    End Sub
-
-    Private Shared Sub WaitUntilEnabled(f As Form, item As String)
-        Assert.NotNull(WaitFor(Function() If(OnUi(f, Function() FindItem(f, item).Enabled), f, Nothing), 10))
-    End Sub
-
-    Private Shared Sub EnterAdminMode(main As Form, clients As Form)
-        PickMenu(main, Function(m) m.AdminModeToolStripMenuItem)
-        Dim password = WaitForForm("frmAdminPassword")
-        OnUi(password, Sub() Field(password, "PasswordTextBox").Text = "adminpass1")
-        Click(password, "OKButton")
-        Assert.NotNull(WaitFor(Function() If(OnUi(clients, Function() Field(clients, "AdminModeLabel").Visible), clients, Nothing), 10))
     End Sub
 
     ''' <summary>Gives a stored client another first name, date of birth and gender (0 Male, 1 Female).</summary>

@@ -18,11 +18,6 @@ Public Class DeviceTests
         Environment.SetEnvironmentVariable("ZENLEREX_DEVICE_FILE", copy)
     End Sub
 
-    ''' <summary>Picks a Tools menu entry of the main window.</summary>
-    Private Shared Sub ClickMenu(main As Form, pick As Func(Of zenlerex.frmMain, ToolStripItem))
-        OnUiAsync(main, Sub() pick(DirectCast(main, zenlerex.frmMain)).PerformClick())
-    End Sub
-
     Private Shared Function Text(f As Form, name As String) As String
         Return OnUi(f, Function() f.Controls.Find(name, True)(0).Text)
     End Function
@@ -31,7 +26,7 @@ Public Class DeviceTests
     Public Sub CalibrationDetailsShowTheDeviceEeprom()
         AttachDevice("device-air.txt")
         Dim main = StartAndLogIn()
-        ClickMenu(main, Function(m) m.CalibrationDetailsToolStripMenuItem)
+        PickMenu(main, Function(m) m.CalibrationDetailsToolStripMenuItem)
         Dim details = WaitForForm("frmCalibDetails")
         Assert.Equal("Serial Number: ZX0000000001", Text(details, "LabelSerialNumber"))
         Assert.Equal("Manufacturing Date: " & CStr(New Date(2015, 1, 1)), Text(details, "LabelManufactureDate"))
@@ -41,7 +36,7 @@ Public Class DeviceTests
     Public Sub CalibrationWithoutDeviceShowsNoInstrument()
         Environment.SetEnvironmentVariable("ZENLEREX_DEVICE_FILE", IO.Path.Combine(IO.Path.GetTempPath(), "no-such-device.txt"))
         Dim main = StartAndLogIn()
-        ClickMenu(main, Function(m) m.CalibrationDetailsToolStripMenuItem)
+        PickMenu(main, Function(m) m.CalibrationDetailsToolStripMenuItem)
         Answer("Connection to ZENLEREX has failed", "OK")
     End Sub
 
@@ -95,7 +90,7 @@ Public Class DeviceTests
     Public Sub FlowCalibrationWritesTheConstantFoundFromTwoStrokes()
         AttachDevice("device-flow.txt")
         Dim main = StartAndLogIn()
-        ClickMenu(main, Function(m) m.mnuFlow)
+        PickMenu(main, Function(m) m.mnuFlow)
         Dim flow = WaitForForm("frmFlowCalibration")
         Click(flow, "_Toolbar1_Button1")
         Answer("Flow Calibration Complete", "OK", 90)
@@ -103,7 +98,7 @@ Public Class DeviceTests
         Dim constant = CDbl(Text(flow, "txtC"))
         Assert.InRange(constant, 1.0, 1.15)
         Click(flow, "_Toolbar1_Button3")
-        ClickMenu(main, Function(m) m.CalibrationDetailsToolStripMenuItem)
+        PickMenu(main, Function(m) m.CalibrationDetailsToolStripMenuItem)
         Dim details = WaitForForm("frmCalibDetails")
         Assert.Equal("Flow Sensor Calibration Value: " & Math.Round(constant, 5).ToString(), Text(details, "LabelFlowSensor"))
     End Sub
@@ -112,7 +107,7 @@ Public Class DeviceTests
     Public Sub GasCalibrationStoresTheZeroPointDateAndMethod()
         AttachDevice("device-nitrogen.txt")
         Dim main = StartAndLogIn()
-        ClickMenu(main, Function(m) m.mnuGas)
+        PickMenu(main, Function(m) m.mnuGas)
         Dim gas = WaitForForm("frmGasCalibration")
         ' Under Xvfb no window manager activates the dialog: raise its Activated as one would.
         OnUi(gas, Sub() GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(gas, {EventArgs.Empty}))
@@ -126,14 +121,10 @@ Public Class DeviceTests
         Loop
         Answer("CO2 Calibration Complete", "OK")
         Click(gas, "GasCalibCloseBtn")
-        ClickMenu(main, Function(m) m.CalibrationDetailsToolStripMenuItem)
+        PickMenu(main, Function(m) m.CalibrationDetailsToolStripMenuItem)
         Dim details = WaitForForm("frmCalibDetails")
         Assert.Equal("Calibration Date: " & CStr(Today), Text(details, "LabelCO2CalibDate"))
         Assert.Equal("Calibration Constant (Zero Point): 0", Text(details, "LabelCO2ZeroPoint"))
         Assert.Equal("CO2 Calibration Technique: Calibrated in 0% CO2 (e.g. N2)", Text(details, "LabelCO2CalibMethod"))
-    End Sub
-
-    Private Shared Sub WaitUntilEnabled(f As Form, item As String, seconds As Integer)
-        Assert.True(WaitFor(Function() If(OnUi(f, Function() FindItem(f, item).Enabled), f, Nothing), seconds) IsNot Nothing, item & " never became enabled")
     End Sub
 End Class

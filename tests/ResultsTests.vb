@@ -31,14 +31,6 @@ Public Class ResultsTests
         Return ds.ZenleRexMeasurements.Count
     End Function
 
-    Private Sub EnterAdminMode(main As Form)
-        PickMenu(main, Function(f) f.AdminModeToolStripMenuItem)
-        Dim admin = WaitForForm("frmAdminPassword")
-        OnUi(admin, Sub() admin.Controls.Find("PasswordTextBox", True)(0).Text = "adminpass1")
-        Click(admin, "OKButton")
-        WaitFor(Function() If(admin.Visible, Nothing, admin), 10)
-    End Sub
-
     Private Sub WaitUntil(f As Form, condition As Func(Of Boolean), what As String)
         If WaitFor(Function() If(OnUi(f, condition), f, Nothing), 20) Is Nothing Then Throw New TimeoutException(what)
     End Sub
@@ -89,7 +81,7 @@ Public Class ResultsTests
         Click(main, "MainResultsBtn")
         Dim results = WaitForForm("frmResult")
         Dim testGrid = DirectCast(results.Controls.Find("TestDataGridView", True)(0), DataGridView)
-        WaitUntil(results, Function() testGrid.RowCount = 2 AndAlso results.Controls.Find("ResultMovebtn", True).Length + 1 > 0, "Brown's two tests are not listed")
+        WaitUntil(results, Function() testGrid.RowCount = 2, "Brown's two tests are not listed")
 
         ' move the current (latest) test to Adams
         Click(results, "ResultMovebtn")

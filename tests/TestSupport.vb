@@ -251,4 +251,19 @@ Friend Module TestSupport
                     End Function
         If WaitFor(Function() If(shown(), f, Nothing), seconds) Is Nothing Then Throw New TimeoutException(f.Name & " did not finish showing")
     End Sub
+    ''' <summary>Waits until a toolbar button of the form is enabled.</summary>
+    Sub WaitUntilEnabled(f As Form, item As String, Optional seconds As Integer = 10)
+        Assert.True(WaitFor(Function() If(OnUi(f, Function() FindItem(f, item).Enabled), f, Nothing), seconds) IsNot Nothing, item & " never became enabled")
+    End Sub
+
+    ''' <summary>Tools ▸ Admin Mode with the admin password StartAndLogIn sets, until the client screen shows admin mode.</summary>
+    Sub EnterAdminMode(main As Form)
+        PickMenu(main, Function(m) m.AdminModeToolStripMenuItem)
+        Dim password = WaitForForm("frmAdminPassword")
+        OnUi(password, Sub() password.Controls.Find("PasswordTextBox", True)(0).Text = "adminpass1")
+        Click(password, "OKButton")
+        Dim clients = WaitForForm("frmClient")
+        Dim label = clients.Controls.Find("AdminModeLabel", True)(0)
+        Assert.NotNull(WaitFor(Function() If(OnUi(clients, Function() label.Visible), clients, Nothing), 10))
+    End Sub
 End Module
