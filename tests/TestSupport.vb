@@ -93,7 +93,7 @@ Friend Module TestSupport
 
     ''' <summary>Waits for a visible form of the program by name.</summary>
     Function WaitForForm(name As String, Optional seconds As Integer = 30) As Form
-        Dim found = WaitFor(Function() OpenForms().FirstOrDefault(Function(f) f.Name = name AndAlso f.Visible), seconds)
+        Dim found = WaitFor(Function() OpenForms().LastOrDefault(Function(f) f.Name = name AndAlso f.Visible AndAlso Not f.IsDisposed), seconds)
         If found Is Nothing Then Throw New TimeoutException("No form " & name & "; open: " & String.Join(", ", OpenForms().Select(Function(f) f.Name & "/" & f.Text)))
         ' under Mono a form turns visible before its Load has run (which may clear what a test types): wait for Shown
         Dim shown = GetType(Form).GetField("shown_raised", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
@@ -196,6 +196,11 @@ Friend Module TestSupport
                     OnUi(forms(0), Sub()
                                        For Each f In OpenForms()
                                            f.Dispose()
+                                       Next
+                                       ' hidden dialogs are not in OpenForms: under Mono an undisposed form fails in its finalizer
+                                       Dim defaultInstances = zenlerex.My.MyProject.Forms
+                                       For Each field In defaultInstances.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+                                           TryCast(field.GetValue(defaultInstances), Form)?.Dispose()
                                        Next
                                        Application.ExitThread()
                                    End Sub)
