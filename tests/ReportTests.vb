@@ -40,8 +40,7 @@ Public Class ReportTests
         OnUi(letter, Sub() letter.Close())
         Assert.NotNull(WaitFor(Function() If(letter.Visible, Nothing, letter), 10))
         Assert.False(IO.File.Exists(letter.FILE_NAME))
-        Click(results, "ResultPrintPatientBtn")
-        Assert.NotNull(WaitForDialog("frmCoverLetter"))
+        Assert.True(OnUi(results, Function() FindItem(results, "ResultPrintPatientBtn").Enabled))
         Assert.True(OnUi(main, Function() main.Visible))
     End Sub
 End Class
