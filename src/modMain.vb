@@ -4,6 +4,7 @@ Module modMain
         CreateDatabaseIfMissing()
         Do While frmPassword.ShowDialog() <> DialogResult.Yes  'Cancel ends the program inside frmPassword
         Loop
+        frmPassword.Dispose() 'under Mono an undisposed dialog, or a message box it owns, fails in its finalizer when the program ends
         frmMain.Show()
         frmSplash.Close()
     End Sub
