@@ -7,31 +7,19 @@ Public Class StartupTests
 
     <Fact>
     Public Sub StartShowsLoginThenMainWindowWithClientList()
-        Dim dataFile = NewDataFile()
-        StartProgram()
-        Dim login = WaitForForm("frmPassword")
         ' a new data file has no password yet: the program's own Emergency reset sets both
-        OnUi(login, Sub() login.Controls.Find("PasswordTextBox", True)(0).Text = "Emergency")
-        Click(login, "OKButton")
-        Answer("Password reset invoked", "OK")
-        Dim setPassword = WaitForForm("frmSetPassword")
-        OnUi(setPassword, Sub()
-                              setPassword.Controls.Find("NewPassword1TextBox", True)(0).Text = "userpass1"
-                              setPassword.Controls.Find("NewPassword2TextBox", True)(0).Text = "userpass1"
-                              setPassword.Controls.Find("NewAdminPassword1TextBox", True)(0).Text = "adminpass1"
-                              setPassword.Controls.Find("NewAdminPassword2TextBox", True)(0).Text = "adminpass1"
-                          End Sub)
-        Click(setPassword, "SetPasswordOKbtn")
-        WaitForForm("frmMain")
+        StartAndLogIn()
         StopProgram()
 
         ' the next start logs in with the user password; a wrong one is refused first
         StartProgram()
-        login = WaitForForm("frmPassword")
+        Dim login = WaitForDialog("frmPassword")
         OnUi(login, Sub() login.Controls.Find("PasswordTextBox", True)(0).Text = "wrongpass")
+        Dim refusedWindow = OnUi(login, Function() login.Handle)
         Click(login, "OKButton")
+        WaitUntilShown(login, replacing:=refusedWindow)
         Dim invalid = login.Controls.Find("InvalidPasswordLabel", True)(0)
-        Assert.NotNull(WaitFor(Function() If(OnUi(login, Function() invalid.Visible), invalid, Nothing), 10))
+        Assert.True(OnUi(login, Function() invalid.Visible))
         OnUi(login, Sub() login.Controls.Find("PasswordTextBox", True)(0).Text = "userpass1")
         Click(login, "OKButton")
         Dim main = WaitForForm("frmMain")

@@ -246,10 +246,11 @@ Friend Module TestSupport
         Return found
     End Function
 
-    Sub WaitUntilShown(f As Form, Optional seconds As Integer = 30)
+    ''' <param name="replacing">the window of a dialog that closes to be shown again, as a refused login is: wait for its new window</param>
+    Sub WaitUntilShown(f As Form, Optional seconds As Integer = 30, Optional replacing As IntPtr = Nothing)
         Dim shown = Function()
                         Try
-                            Return f.IsHandleCreated AndAlso OnUi(f, Function() f.Visible AndAlso AllControls(f).OfType(Of TextBoxBase)().Where(Function(c) c.Visible).All(Function(c) c.IsHandleCreated))
+                            Return f.IsHandleCreated AndAlso OnUi(f, Function() f.Handle <> replacing AndAlso f.Visible AndAlso AllControls(f).OfType(Of TextBoxBase)().Where(Function(c) c.Visible).All(Function(c) c.IsHandleCreated))
                         Catch ex As InvalidOperationException ' closed meanwhile: a dialog shown again gets a new window
                             Return False
                         End Try
