@@ -586,8 +586,9 @@ Partial Friend Class frmTest
                 VO2 = VO2STPD(VEBTPD, aveO2, aveCO2, FIO2, FICO2)
                 VCO2 = VCO2STPD(VEBTPD, aveO2, aveCO2, FIO2, FICO2)
                 BindingNavigatorAddNewItem.PerformClick()
-                ' Mono's grid stays on its previous row: make the added row current for the writes below.
-                ZenleRexMeasurementsDataGridView.CurrentCell = ZenleRexMeasurementsDataGridView.Rows(ZenleRexMeasurementsDataGridView.RowCount - 1).Cells("TimeCol")
+                ' Mono's grid stays on its previous row: make the added (last bound) row current for the
+                ' writes below. Mono's grid may show blank rows after the bound ones, so its row count is not used.
+                ZenleRexMeasurementsDataGridView.CurrentCell = ZenleRexMeasurementsDataGridView.Rows(ZenleRexMeasurementsBindingSource.Count - 1).Cells("TimeCol")
                 ZenleRexMeasurementsDataGridView.CurrentRow.Cells("MeasurementIdCol").Value = Guid.NewGuid
                 ZenleRexMeasurementsDataGridView.CurrentRow.Cells("TestIdCol").Value = CurrentTestId
                 ZenleRexMeasurementsDataGridView.CurrentRow.Cells("TimeCol").Value = timerText / 10

@@ -124,9 +124,10 @@ Partial Friend Class frmTest
                         TestState = TestStateEnum.COLLECTANTHROPOMETRIC
                         SetButtons(TestState)
                         GetInfoText("Anthropometric")
-                        ' The loop relies on each click removing one row. The rows leave the bound
-                        ' data only, because nothing in this branch writes to the database.
-                        While ZenleRexMeasurementsDataGridView.Rows.Count > 0
+                        ' The loop relies on each click removing one bound row (Mono's grid also shows
+                        ' blank rows after them, so its row count is not used). The rows leave the
+                        ' bound data only, because nothing in this branch writes to the database.
+                        While ZenleRexMeasurementsBindingSource.Count > 0
                             ZenleRexMeasurementsBindingNavigator.DeleteItem.PerformClick()
                         End While
                         GetInfoText("TestScreen")

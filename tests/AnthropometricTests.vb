@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The anthropometric data of a test (frmAnthropometric) through its three callers: the
 ''' Anthropometric step of a test, the Anthropometric button on Results and the practitioner
-''' report; and stopping a running test through frmAreYouSure.
+''' report; and stopping a running test through frmAreYouSure, then cancelling it.
 ''' </summary>
 Public Class AnthropometricTests
     Implements IDisposable
@@ -26,7 +26,7 @@ Public Class AnthropometricTests
     End Sub
 
     <Fact>
-    Public Sub TestScreenAnthropometricStepReachesTheSavedTestAndStopTestAsksFirst()
+    Public Sub TestScreenAnthropometricStepStopTestAsksFirstAndCancelDiscardsTheTest()
         deviceFile = IO.Path.GetTempFileName()
         IO.File.WriteAllText(deviceFile, DeviceInput)
         Environment.SetEnvironmentVariable("ZENLEREX_DEVICE_FILE", deviceFile)
@@ -38,7 +38,7 @@ Public Class AnthropometricTests
         Dim test = WaitForForm("frmTest")
 
         Click(test, "TestAnthroBtn")
-        Dim anthro = WaitForForm("frmAnthropometric")
+        Dim anthro = WaitForDialog("frmAnthropometric")
         OnUi(anthro, Sub()
                          anthro.Controls("WeightTextBox").Text = "72.5"
                          anthro.Controls("WaistCircumferenceTextBox").Text = "81"
@@ -50,8 +50,9 @@ Public Class AnthropometricTests
         WaitUntilEnabled(test, "TestStartBtn", 120)
         Click(test, "TestStartBtn")
         WaitUntilEnabled(test, "TestStopBtn", 10)
-        ' The first breath is complete after about 10 seconds.
-        Threading.Thread.Sleep(12000)
+        ' A breath is complete every 5 seconds after the first 10; Mono's grid shows blank rows after two.
+        Dim breaths = DirectCast(test, zenlerex.frmTest).ZenleRexMeasurementsBindingSource
+        WaitFor(Function() If(OnUi(test, Function() breaths.Count) >= 2, test, Nothing), 60)
 
         Click(test, "TestStopBtn")
         Click(WaitForForm("frmAreYouSure"), "AreYouSureNobtn")
@@ -60,15 +61,19 @@ Public Class AnthropometricTests
 
         Click(test, "TestStopBtn")
         Click(WaitForForm("frmAreYouSure"), "AreYouSureYesbtn")
-        WaitUntilEnabled(test, "TestSaveBtn", 60)
-        Click(test, "TestSaveBtn")
+        WaitUntilEnabled(test, "TestCancelBtn", 60)
+        ' OK wrote the entered values into the new test's row
+        Dim testRow = OnUi(test, Function() DirectCast(DirectCast(test, zenlerex.frmTest).TestBindingSource.Current, DataRowView))
+        Assert.Equal({72.5, 81.0}, {CDbl(testRow("Weight")), CDbl(testRow("WaistCircumference"))})
+        Assert.True(CBool(testRow("AnthropometricData")))
 
-        Dim saved = WaitFor(Function() SavedTests(clientId).SingleOrDefault(), 30)
-        Assert.NotNull(saved)
-        Assert.Equal(72.5, CDbl(saved("Weight")))
-        Assert.Equal(81.0, CDbl(saved("WaistCircumference")))
-        Assert.True(saved.IsNull("HipCircumference"))
-        Assert.True(CBool(saved("AnthropometricData")))
+        ' Cancel discards the test's breath rows, writes nothing and goes back to the Anthropometric step.
+        Click(test, "TestCancelBtn")
+        Answer("Are you sure you want to Cancel?", "Yes")
+        WaitUntilEnabled(main, "MainResultsBtn")
+        Assert.Equal(0, OnUi(test, Function() breaths.Count))
+        Assert.True(OnUi(test, Function() FindItem(test, "TestAnthroBtn").Enabled AndAlso Not FindItem(test, "TestSaveBtn").Enabled))
+        Assert.Empty(SavedTests(clientId))
     End Sub
 
     <Fact>
@@ -83,7 +88,7 @@ Public Class AnthropometricTests
         Dim rmrBefore = CDbl(WaitFor(Function() If(SavedTests(clientId).Single().IsNull("RMR"), Nothing, SavedTests(clientId).Single()("RMR")), 20))
 
         Click(result, "ResultAnthropometricBtn")
-        Dim anthro = WaitForForm("frmAnthropometric")
+        Dim anthro = WaitForDialog("frmAnthropometric")
         Assert.Contains("Anthropometric Data recorded", OnUi(anthro, Function() anthro.Controls("InitialDateLabel").Text))
         OnUi(anthro, Sub()
                          anthro.Controls("WeightTextBox").Text = "110"
@@ -150,7 +155,7 @@ Public Class AnthropometricTests
     ' Starts the program again on the same data file and logs in with the user password.
     Private Function LogInAgain() As Form
         StartProgram()
-        Dim login = WaitForForm("frmPassword")
+        Dim login = WaitForDialog("frmPassword")
         OnUi(login, Sub() login.Controls.Find("PasswordTextBox", True)(0).Text = "userpass1")
         Click(login, "OKButton")
         Return WaitForForm("frmMain")

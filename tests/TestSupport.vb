@@ -265,7 +265,7 @@ Friend Module TestSupport
     ''' <summary>Tools ▸ Admin Mode with the admin password StartAndLogIn sets, until the client screen shows admin mode.</summary>
     Sub EnterAdminMode(main As Form)
         PickMenu(main, Function(m) m.AdminModeToolStripMenuItem)
-        Dim password = WaitForForm("frmAdminPassword")
+        Dim password = WaitForDialog("frmAdminPassword")
         OnUi(password, Sub() password.Controls.Find("PasswordTextBox", True)(0).Text = "adminpass1")
         Click(password, "OKButton")
         Dim clients = WaitForForm("frmClient")
