@@ -79,7 +79,10 @@ Friend Class frmClient
         AdminModeLabel.Visible = False
         clientfilterstring = " AND InActiveCard = False"
         emptyfilterstring = "InActiveCard = False"
-        ' Hides inactive clients again, then reselects the current client.
+        ' Hides inactive clients again, then reselects the current client. Mono pushes the current
+        ' row to the bound controls before it fits the position to the filtered list, so the list
+        ' starts from its first row, as in loadClientList: a hidden client would stay current.
+        ClientBindingSource.MoveFirst()
         ClientBindingSource.Filter = "InActiveCard = False"
         FillGridandFind(ClientIdTextBox.Text)
     End Sub
@@ -246,6 +249,9 @@ Friend Class frmClient
                 ClientDeleteBtn.Enabled = False
             Case "Edit"
                 ' edit an existing client record
+                ' Mono's Binding writes a field into the row when it is left, without beginning an edit
+                ' on the row: begin it here, so that Cancel's CancelEdit undoes every field.
+                CType(ClientBindingSource.Current, DataRowView).BeginEdit()
                 frmMain.SearchGroupBox.Enabled = False
                 lockTextbox(False)
                 ClientNewBtn.Enabled = False

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The client screen (frmClient) and the search box of the main window: browse and select,
-''' search, add, edit (with Inactive Card in admin mode) and delete a client with its tests.
+''' search, add, edit or cancel an edit (with Inactive Card in admin mode) and delete a client with its tests.
 ''' </summary>
 Public Class ClientTests
     Implements IDisposable
@@ -129,12 +129,40 @@ Public Class ClientTests
         Assert.True(CBool(carter("InActiveCard")))
         AssertListed(clients, "Baker", "Carter")
 
-        ' Carter, the current client, is hidden now: the program says it cannot find it again.
+        ' Carter, the current client, is hidden now: User Mode lists Baker alone, with no message.
         PickMenu(main, Function(m) m.UserModeToolStripMenuItem)
-        Answer("Error finding client in database", "OK")
-        Answer("Error finding client.", "OK")
         AssertListed(clients, "Baker")
+        Assert.Null(WaitFor(Function() OpenForms().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm"), 2))
         Assert.False(OnUi(clients, Function() Field(clients, "ClientInactiveCardCheckBox").Visible))
+    End Sub
+
+    <Fact>
+    Public Sub CancelOfAnEditKeepsTheClientAsItWasWhenAnotherIsSaved()
+        StartAndLogIn(seed:=Sub()
+                                 AddClientWithTests("Baker")
+                                 AddClientWithTests("Carter")
+                             End Sub)
+        Dim clients = WaitForForm("frmClient")
+        SelectRow(clients, 1)
+        Click(clients, "ClientEditBtn")
+        WaitUntilEnabled(clients, "ClientSaveBtn")
+        OnUi(clients, Sub()
+                          Type(clients, "CityTextBox", "Brisbane")
+                          Type(clients, "WeightTextBox", "95")
+                      End Sub)
+        Click(clients, "ClientCancelBtn")
+        Answer("Are you sure you want to cancel?", "Yes")
+        WaitUntilEnabled(clients, "ClientEditBtn")
+        Assert.Equal({"", "70"}, OnUi(clients, Function() {Field(clients, "CityTextBox").Text, Field(clients, "WeightTextBox").Text}))
+
+        SelectRow(clients, 0)
+        Click(clients, "ClientEditBtn")
+        WaitUntilEnabled(clients, "ClientSaveBtn")
+        Click(clients, "ClientSaveBtn")
+        WaitUntilEnabled(clients, "ClientNewBtn")
+        Dim carter = StoredClients().Single(Function(r) r("SName").Equals("Carter"))
+        Assert.True(carter.IsNull("City"))
+        Assert.Equal(70.0, CDbl(carter("Weight")))
     End Sub
 
     <Fact>
