@@ -52,7 +52,7 @@ Public Class AnthropometricTests
         WaitUntilEnabled(test, "TestStopBtn", 10)
         ' A breath is complete every 5 seconds after the first 10; Mono's grid shows blank rows after two.
         Dim breaths = DirectCast(test, zenlerex.frmTest).ZenleRexMeasurementsBindingSource
-        WaitFor(Function() If(OnUi(test, Function() breaths.Count) >= 2, test, Nothing), 60)
+        Assert.NotNull(WaitFor(Function() If(OnUi(test, Function() breaths.Count) >= 2, test, Nothing), 60))
 
         Click(test, "TestStopBtn")
         Click(WaitForForm("frmAreYouSure"), "AreYouSureNobtn")

@@ -155,6 +155,7 @@ Public Class ClientTests
         WaitUntilEnabled(clients, "ClientEditBtn")
         Assert.Equal({"", "70"}, OnUi(clients, Function() {Field(clients, "CityTextBox").Text, Field(clients, "WeightTextBox").Text}))
 
+        ' the next save, of another client, writes nothing of the cancelled edit
         SelectRow(clients, 0)
         Click(clients, "ClientEditBtn")
         WaitUntilEnabled(clients, "ClientSaveBtn")
