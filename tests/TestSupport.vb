@@ -212,6 +212,10 @@ Friend Module TestSupport
             End Try
         Next
         uiThread?.Join(10000)
+        ' libgdiplus frees fonts unsafely when the finalizer thread deletes them while another thread
+        ' makes fonts (a double free that ends the test host): finalize this program's before the next starts
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     ''' <summary>Picks an entry of the main window's menus, given by its field.</summary>
