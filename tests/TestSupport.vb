@@ -187,22 +187,30 @@ Friend Module TestSupport
         For round = 1 To 10
             ' Mono keeps the splash, closed while it loads, in OpenForms: call on a live form
             Dim forms = OpenForms().Where(Function(f) Not f.IsDisposed AndAlso f.IsHandleCreated).ToList()
-            If forms.Count = 0 OrElse uiThread Is Nothing OrElse Not uiThread.IsAlive Then Exit For
+            If uiThread Is Nothing OrElse Not uiThread.IsAlive Then Exit For
+            ' none while the program changes OpenForms as it is read: look again
+            If forms.Count = 0 Then
+                Thread.Sleep(200)
+                Continue For
+            End If
             Try
                 OnUi(forms(0), Sub()
                                End Sub)
                 Dim dialog = OpenForms().LastOrDefault(Function(f) Not f.IsDisposed AndAlso f.Visible AndAlso f.Modal)
                 If dialog Is Nothing OrElse round = 10 Then
                     OnUi(forms(0), Sub()
-                                       For Each f In OpenForms()
-                                           f.Dispose()
-                                       Next
-                                       ' hidden dialogs are not in OpenForms: under Mono an undisposed form fails in its finalizer
-                                       Dim defaultInstances = zenlerex.My.MyProject.Forms
-                                       For Each field In defaultInstances.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
-                                           TryCast(field.GetValue(defaultInstances), Form)?.Dispose()
-                                       Next
-                                       Application.ExitThread()
+                                       Try
+                                           For Each f In OpenForms()
+                                               f.Dispose()
+                                           Next
+                                           ' hidden dialogs are not in OpenForms: under Mono an undisposed form fails in its finalizer
+                                           Dim defaultInstances = zenlerex.My.MyProject.Forms
+                                           For Each field In defaultInstances.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+                                               TryCast(field.GetValue(defaultInstances), Form)?.Dispose()
+                                           Next
+                                       Finally
+                                           Application.ExitThread()
+                                       End Try
                                    End Sub)
                     Exit For
                 End If
@@ -211,7 +219,8 @@ Friend Module TestSupport
             Catch ex As Exception
             End Try
         Next
-        uiThread?.Join(10000)
+        ' a program still running beside the next one takes X events meant for it, and both stop
+        If uiThread IsNot Nothing AndAlso Not uiThread.Join(60000) Then Throw New TimeoutException("The program's UI thread did not end")
         ' libgdiplus frees fonts unsafely when the finalizer thread deletes them while another thread
         ' makes fonts (a double free that ends the test host): finalize this program's before the next starts
         GC.Collect()
