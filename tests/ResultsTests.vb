@@ -120,8 +120,7 @@ Public Class ResultsTests
         WaitUntil(results, Function() lblREP.Text.Contains("1700"), "the latest test is not shown")
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "export-" & Guid.NewGuid.ToString("N") & ".csv")
         Click(results, "ResultExportResultsBtn")
-        SaveAs(file)
-        Dim lines = WaitFor(Function() If(IO.File.Exists(file), IO.File.ReadAllLines(file), Nothing), 20)
+        Dim lines = ExportTo(results, file)
         Assert.Equal("Name, Ann Smith", lines(0))
         Assert.Contains("Energy Production (REP), 1700", lines)
         Assert.Contains("RQ Score, 0.88", lines)
@@ -134,10 +133,17 @@ Public Class ResultsTests
         OnUi(results, Sub() testGrid.SelectAll())
         Dim multiFile = IO.Path.Combine(IO.Path.GetTempPath(), "export-" & Guid.NewGuid.ToString("N") & ".csv")
         Click(results, "ResultExportMultiBtn")
-        SaveAs(multiFile)
-        lines = WaitFor(Function() If(IO.File.Exists(multiFile), IO.File.ReadAllLines(multiFile), Nothing), 20)
+        lines = ExportTo(results, multiFile)
         Assert.Equal("Name, Ann Smith", lines(0))
         Assert.StartsWith("DateTime,REP,RQ,", lines(2))
         Assert.Equal(2, lines.Skip(3).Count(Function(l) l.Trim() <> ""))
     End Sub
+
+    ''' <summary>Answers the export's file dialog and reads the file once Results' click handler, which writes it, has ended.</summary>
+    Private Shared Function ExportTo(results As Form, file As String) As String()
+        SaveAs(file)
+        OnUi(results, Sub()
+                      End Sub)
+        Return IO.File.ReadAllLines(file)
+    End Function
 End Class
