@@ -22,6 +22,15 @@ Friend Module TestSupport
                                   AddHandler Application.ThreadException, Sub(sender, e) Console.WriteLine("UI thread: " & e.Exception.ToString())
                                   Try
                                       zenlerex.My.MyApplication.Main(New String() {})
+                                      ' once the program's loop has ended its windows are disposed on its own thread;
+                                      ' hidden dialogs are not in OpenForms: under Mono an undisposed form fails in its finalizer
+                                      For Each f In OpenForms()
+                                          f.Dispose()
+                                      Next
+                                      Dim defaultInstances = zenlerex.My.MyProject.Forms
+                                      For Each field In defaultInstances.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+                                          TryCast(field.GetValue(defaultInstances), Form)?.Dispose()
+                                      Next
                                   Catch ex As Exception
                                       Console.WriteLine("UI thread: " & ex.ToString())
                                   End Try
@@ -180,42 +189,31 @@ Friend Module TestSupport
     End Function
 
     ''' <summary>
-    ''' Ends the program's UI thread and closes its windows: first lets what a test started finish,
-    ''' then ends open dialogs from the top as Cancel would, then disposes the rest.
+    ''' Ends the program's UI thread, which then disposes its windows: first lets what a test started
+    ''' finish, then ends open dialogs from the top as Cancel would, then ends the program's loop.
     ''' </summary>
     Sub StopProgram()
         For round = 1 To 10
-            ' Mono keeps the splash, closed while it loads, in OpenForms: call on a live form
-            Dim forms = OpenForms().Where(Function(f) Not f.IsDisposed AndAlso f.IsHandleCreated).ToList()
             If uiThread Is Nothing OrElse Not uiThread.IsAlive Then Exit For
-            ' none while the program changes OpenForms as it is read: look again
-            If forms.Count = 0 Then
+            ' Mono keeps the splash, closed while it loads, in OpenForms: call on a live form
+            Dim live = OpenForms().FirstOrDefault(Function(f) Not f.IsDisposed AndAlso f.IsHandleCreated)
+            If live Is Nothing Then ' none while the program changes OpenForms as it is read: look again
                 Thread.Sleep(200)
                 Continue For
             End If
             Try
-                OnUi(forms(0), Sub()
-                               End Sub)
+                ' a call that is never answered (its window went meanwhile) must not stop the tests
+                live.BeginInvoke(Sub()
+                                 End Sub).AsyncWaitHandle.WaitOne(10000)
                 Dim dialog = OpenForms().LastOrDefault(Function(f) Not f.IsDisposed AndAlso f.Visible AndAlso f.Modal)
                 If dialog Is Nothing OrElse round = 10 Then
-                    OnUi(forms(0), Sub()
-                                       Try
-                                           For Each f In OpenForms()
-                                               f.Dispose()
-                                           Next
-                                           ' hidden dialogs are not in OpenForms: under Mono an undisposed form fails in its finalizer
-                                           Dim defaultInstances = zenlerex.My.MyProject.Forms
-                                           For Each field In defaultInstances.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
-                                               TryCast(field.GetValue(defaultInstances), Form)?.Dispose()
-                                           Next
-                                       Finally
-                                           Application.ExitThread()
-                                       End Try
-                                   End Sub)
-                    Exit For
+                    ' a modal loop still ending takes the quit meant for the program's loop: ask until the thread ends
+                    OnUiAsync(live, Sub() Application.ExitThread())
+                    uiThread.Join(3000)
+                Else
+                    OnUiAsync(dialog, Sub() dialog.DialogResult = DialogResult.Cancel)
+                    WaitFor(Function() If(dialog.IsDisposed OrElse Not dialog.Visible, dialog, Nothing), 5)
                 End If
-                OnUiAsync(dialog, Sub() dialog.DialogResult = DialogResult.Cancel)
-                WaitFor(Function() If(dialog.IsDisposed OrElse Not dialog.Visible, dialog, Nothing), 5)
             Catch ex As Exception
             End Try
         Next
