@@ -44,6 +44,7 @@ Public Class frmCalibDetails
         End If
 
         If Not modMicrochip.eepromSetSteering(hComm, True) Then
+            eepromClose(hComm)
             MsgBox("Connection to ZENLEREX has failed")
 
             Me.Close()
@@ -51,6 +52,7 @@ Public Class frmCalibDetails
             Exit Sub
         End If
 
+        Try
         LabelCO2CalibDate.Text = "Calibration Date: " & ParseDateFromEeprom(readLCCDate(hComm))
         LabelCO2ZeroPoint.Text = "Calibration Constant (Zero Point): " & readCO2CalibrationResult(hComm).ToString()
 
@@ -85,9 +87,11 @@ Public Class frmCalibDetails
         LabelSerialNumber.Text = "Serial Number: " + readDeviceSerialNumber(hComm)
         LabelManufactureDate.Text = "Manufacturing Date: " & ParseDateFromEeprom(readManufacturedDate(hComm))
 
-        ' Steering is switched off before the handle is released, the reverse of the opening
-        ' order.
-        eepromSetSteering(hComm, False)
-        eepromClose(hComm)
+        Finally
+            ' Steering is switched off before the handle is released, the reverse of the opening
+            ' order.
+            eepromSetSteering(hComm, False)
+            eepromClose(hComm)
+        End Try
     End Sub
 End Class
