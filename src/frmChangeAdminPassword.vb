@@ -13,8 +13,8 @@ Public Class frmChangeAdminPassword
             Me.PasswordsBindingSource.EndEdit()
             Me.PasswordsTableAdapter.Update(Me.ZenlerexDataSet)
             MsgBox("Your Admin Password has been updated")
+            Close()
         End If
-        Close()
     End Sub
 
     Private Sub ChangeAdminPasswordCancelbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeAdminPasswordCancelbtn.Click

@@ -101,10 +101,7 @@ Public Class AccountTests
         Fill(change, "OldPasswordTextBox", "userpass1", "NewPassword1TextBox", "newadmin12", "NewPassword2TextBox", "newadmin12")
         Click(change, "ChangeAdminPasswordOKbtn")
         Answer("Old Password incorrect", "OK")
-        WaitFor(Function() If(OnUi(main, Function() change.Visible OrElse change.Modal), Nothing, change), 10)
-
-        PickMenu(main, Function(f) f.ChangeAdminPasswordToolStripMenuItem)
-        change = WaitForDialog("frmChangeAdminPassword")
+        ' the form stays open for another try
         Fill(change, "OldPasswordTextBox", "adminpass1", "NewPassword1TextBox", "newadmin12", "NewPassword2TextBox", "newadmin12")
         Click(change, "ChangeAdminPasswordOKbtn")
         Answer("Your Admin Password has been updated", "OK")
