@@ -16,8 +16,8 @@ Public Class frmChangeUserPassword
             PasswordsBindingSource.EndEdit()
             PasswordsTableAdapter.Update(ZenlerexDataSet)
             MsgBox("Your User Password has been updated")
+            Me.Close()
         End If
-        Me.Close()
     End Sub
 
     Private Sub ChangeUserPasswordCancelbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeUserPasswordCancelbtn.Click, ChangeUserPasswordCancelbtn.Click

@@ -77,18 +77,22 @@ Public Class AccountTests
     <Fact>
     Public Sub ChangeUserPasswordRefusesWrongOldMismatchedAndShortThenStoresTheNewOne()
         Dim main = StartAndLogIn("userpass1", "adminpass1")
+        Dim change As Form = Nothing
         For Each attempt In {({"wrongpass", "newpass12", "newpass12"}, "Old Password incorrect"),
                              ({"userpass1", "newpass12", "newpass13"}, "New Passwords must match"),
                              ({"userpass1", "short", "short"}, "Password must have at least 8 characters"),
                              ({"userpass1", "newpass12", "newpass12"}, "Your User Password has been updated")}
-            PickMenu(main, Function(f) f.ChangeUserPasswordToolStripMenuItem)
-            Dim change = WaitForDialog("frmChangeUserPassword")
+            If change Is Nothing Then
+                PickMenu(main, Function(f) f.ChangeUserPasswordToolStripMenuItem)
+                change = WaitForDialog("frmChangeUserPassword")
+            End If
             Dim p = attempt.Item1
             Fill(change, "OldPasswordTextBox", p(0), "NewPassword1TextBox", p(1), "NewPassword2TextBox", p(2))
             Click(change, "ChangeUserPasswordOKbtn")
             Answer(attempt.Item2, "OK")
-            WaitFor(Function() If(OnUi(main, Function() change.Visible OrElse change.Modal), Nothing, change), 10)
         Next
+        ' each refusal left the form open for another try; the update closes it
+        WaitFor(Function() If(OnUi(main, Function() change.Visible OrElse change.Modal), Nothing, change), 10)
         Assert.Equal({Md5Hex("newpass12"), Md5Hex("adminpass1")}, StoredHashes())
     End Sub
 
