@@ -381,6 +381,7 @@ Friend Class frmClient
                 Me.ClientTableAdapter.Update(Me.ZenlerexDataSet)
             Catch ex As System.Exception
                 MsgBox("Error updating client details in database. " & ex.Message)
+                Exit Sub
             End Try
 
             'Show the client info again and make sure the save is for the right client.
@@ -431,6 +432,7 @@ Friend Class frmClient
             count = DeleteCommand.ExecuteScalar
             DeleteConnection.Close()
         Catch ex As System.Exception
+            If DeleteConnection IsNot Nothing Then DeleteConnection.Close()
             MessageBox.Show("Failed to connect to database." & ControlChars.NewLine & ex.Message)
             Exit Sub
         End Try
@@ -449,6 +451,8 @@ Friend Class frmClient
                 DeleteAdapter = New OleDb.OleDbDataAdapter(DeleteCommand)
                 'Use the open since datasets seem to ignore OLE provider "loose SQL conventions"
                 DeleteConnection.Open()
+                Dim DeleteTransaction As OleDb.OleDbTransaction = DeleteConnection.BeginTransaction()
+                DeleteCommand.Transaction = DeleteTransaction
                 Dim TestDataReader As OleDb.OleDbDataReader
                 TestDataReader = DeleteCommand.ExecuteReader()
 
@@ -461,11 +465,9 @@ Friend Class frmClient
                         ' throws.
                         DeleteCommand.Parameters.AddWithValue("?", TestDataReader.GetString(0))
                         DeleteAdapter = New OleDb.OleDbDataAdapter(DeleteCommand)
-                        ' Each delete commits on its own. An exception part way leaves the earlier
-                        ' deletes committed.
-                        DeleteCommand.Transaction = DeleteConnection.BeginTransaction()
+                        ' All deletes share one transaction, committed once the client is deleted.
+                        DeleteCommand.Transaction = DeleteTransaction
                         DeleteCommand.ExecuteNonQuery()
-                        DeleteCommand.Transaction.Commit()
                     Loop
                 Else
                     Console.WriteLine("No rows found.")
@@ -476,26 +478,23 @@ Friend Class frmClient
                 DeleteCommand = New OleDb.OleDbCommand(SQLString, DeleteConnection)
                 DeleteCommand.Parameters.AddWithValue("?", ClientID)
                 DeleteAdapter = New OleDb.OleDbDataAdapter(DeleteCommand)
-                DeleteCommand.Transaction = DeleteConnection.BeginTransaction()
+                DeleteCommand.Transaction = DeleteTransaction
                 DeleteCommand.ExecuteNonQuery()
-                DeleteCommand.Transaction.Commit()
 
                 ' The reader is closed before the connection is reused for the Client delete.
                 TestDataReader.Close()
                 'Reuse the open connection to operate on Clients now that Tests are done
-                DeleteConnection.Close()
                 SQLString = "DELETE FROM Client WHERE ClientID = ?"
 
                 DeleteCommand = New OleDb.OleDbCommand(SQLString, DeleteConnection)
                 DeleteCommand.Parameters.AddWithValue("?", ClientID)
                 DeleteAdapter = New OleDb.OleDbDataAdapter(DeleteCommand)
-                'Use the open since datasets seem to ignore OLE provider "loose SQL conventions"
-                DeleteConnection.Open()
-                DeleteCommand.Transaction = DeleteConnection.BeginTransaction()
+                DeleteCommand.Transaction = DeleteTransaction
                 DeleteCommand.ExecuteNonQuery()
-                DeleteCommand.Transaction.Commit()
+                DeleteTransaction.Commit()
 
             Catch ex As System.Exception
+                DeleteConnection.Close()
                 MessageBox.Show("Failed to connect to database." & ControlChars.NewLine & ex.Message)
                 Exit Sub
             End Try
@@ -577,10 +576,11 @@ Friend Class frmClient
                 End If
             Next i
 
-            ' With no match, FoundRow stays -1 and Rows(-1) below throws. The catch then reports
-            ' it, so the user sees a second message.
+            ' With no match, FoundRow stays -1, so the message is shown and the selection is left
+            ' as the refill set it.
             If FoundRow = -1 Then
                 MsgBox("Error finding client in database")
+                Exit Sub
             End If
 
             'Then re-establish selection
