@@ -96,7 +96,10 @@ Friend Class frmComparison
         cDialogSave.Filter = "PDF Files (*.pdf) | *.pdf"
         cDialogSave.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         cDialogSave.FileName = frmClient.SNameTextBox.Text & "_" & frmClient.FNameTextBox.Text & "_" & "Comparison" & "_" & CDate(System.DateTime.Now).ToString("yyyyMMddHHmm") & ".pdf"
-        cDialogSave.ShowDialog()
+        If cDialogSave.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
+            PDF.DriverEnd()
+            Exit Sub
+        End If
 
         PDF.FontEmbedding = True
         PDF.SetDefaultConfig()
