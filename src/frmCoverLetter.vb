@@ -211,7 +211,10 @@ Friend Class frmCoverLetter
 
         cDialogSave.FileName = frmClient.SNameTextBox.Text + "_" + frmClient.FNameTextBox.Text + printername + aDate.ToString("yyyyMMddHHmm") + ".pdf"
 
-        cDialogSave.ShowDialog()
+        If cDialogSave.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then
+            PDF.DriverEnd()
+            Exit Sub
+        End If
 
         PDF.FontEmbedding = True
         PDF.SetDefaultConfig()
@@ -275,8 +278,16 @@ Friend Class frmCoverLetter
 
         If (regKeyAppRoot Is Nothing) = False Then
 
-            regKeyAppRoot.SetValue(keyName, footer)
-            regKeyAppRoot.SetValue(headerKeyName, header)
+            If footer Is Nothing Then
+                regKeyAppRoot.DeleteValue(keyName, False)
+            Else
+                regKeyAppRoot.SetValue(keyName, footer)
+            End If
+            If header Is Nothing Then
+                regKeyAppRoot.DeleteValue(headerKeyName, False)
+            Else
+                regKeyAppRoot.SetValue(headerKeyName, header)
+            End If
 
             regKeyAppRoot.Close()
         End If
