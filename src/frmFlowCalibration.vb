@@ -562,14 +562,13 @@ detectMachine_Exit:
                         Case &H5000
                         Case &H7000
                         Case &HF000
-                        ' An unknown channel restarts the connection and nests a fresh
-                        ' StartTransmission using the form fields. When that call returns, this
-                        ' loop carries on, so each restart adds one call level.
+                        ' An unknown channel restarts the connection and the transmission, and
+                        ' this loop carries on reading from the reopened port.
                         Case Else
                             stopZenlerexTransmission(lngHandle)
                             Call stopUSBConnection()
                             Call establishUSBConnection(combMachines.Text, lngHandle)
-                            Call StartTransmission(Conductance, CorrectionFactor, TotalFrequency, StrokeFrequency, FlowValPerBreath, CalFlowVal, Flow, StrokeVolume, Stroke, finishCalibrating, startType, zeroPoint, FlowSD, numCalFlow, firstTurn, startTime, numFlowPerBreath)
+                            res = startZenlerexTransmission(lngHandle)
 
                     End Select
                 End If
@@ -619,12 +618,12 @@ detectMachine_Exit:
             cmdStop.Enabled = True
             StopClick = False
             ' The first pass (CALIBRATE) finds the zero point. The second pass records strokes
-            ' against it and is skipped if the user pressed Stop.
+            ' against it and is skipped if the user pressed Stop or no zero point was found.
             Call StartTransmission(Conductance, CorrectionFactor, TotalFrequency, StrokeFrequency, FlowValPerBreath, CalFlowVal, Flow, StrokeVolume, Stroke, finishCalibrating, startType, zeroPoint, FlowSD, numCalFlow, firstTurn, startTime, numFlowPerBreath)
 
             txtZeroPoint.Text = CStr(zeroPoint)
             startType = TEST
-            If StopClick = False Then
+            If StopClick = False And FlowSD < MAX_FLOW_SD Then
                 Call StartTransmission(Conductance, CorrectionFactor, TotalFrequency, StrokeFrequency, FlowValPerBreath, CalFlowVal, Flow, StrokeVolume, Stroke, finishCalibrating, startType, zeroPoint, FlowSD, numCalFlow, firstTurn, startTime, numFlowPerBreath)
             End If
 
@@ -735,7 +734,7 @@ detectMachine_Exit:
         Dim i As Short
 
         txtTimer.Text = CStr(CDbl(txtTimer.Text) + 1)
-        If (toPt.Y + 10 > 1000) Then
+        If (toPt.x + 10 > GRAPH_WIDTH) Then
             Chart1.Series(0).Points.Clear()
             Chart1.Series(1).Points.Clear()
             Chart1.Series(2).Points.Clear()
@@ -876,7 +875,7 @@ detectMachine_Exit:
                 Next i
                 Call calculateConstant()
 
-                If txtC.Text <> "" Then
+                If txtC.Text <> "" And txtC.BackColor.ToArgb() = System.Drawing.ColorTranslator.FromOle(65280).ToArgb() Then
                     stopZenlerexTransmission(lngHandle)
                     Dim resultWrite As Boolean
                     ' The transmission is stopped before the EEPROM write. The constant is written
