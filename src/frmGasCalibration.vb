@@ -150,7 +150,7 @@ Friend Class frmGasCalibration
 
         Me.combMachines.Items.Clear()
         For ekg = 0 To i - 1
-            If modFTDICHIP.FT_ListDevices(0, Buf, &H40000002) <> 0 Then
+            If modFTDICHIP.FT_ListDevices(CInt(ekg), Buf, &H40000002) <> 0 Then
                 detectMachine = False
                 Exit Function
             Else
