@@ -267,7 +267,7 @@ Friend Class frmGlucoseCalculator
         KeyAscii = modKey.keyIsNumeric(KeyAscii)
 
         ''''''' limit the input of fat percentage value is 100 '''''
-        If IsNumeric(txtFatPercentageValue.Text) = True And Val(txtFatPercentageValue.Text & Chr(KeyAscii)) > 100 Then
+        If IsNumeric(txtFatPercentageValue.Text) = True And Val(txtFatPercentageValue.Text.Remove(txtFatPercentageValue.SelectionStart, txtFatPercentageValue.SelectionLength).Insert(txtFatPercentageValue.SelectionStart, Chr(KeyAscii))) > 100 Then
             MsgBox(modStatus.Status("153"))
             KeyAscii = 0
         End If
@@ -295,6 +295,9 @@ Friend Class frmGlucoseCalculator
                 txtFatPercentageValue.Text = 0
                 Cancel = True
             End If
+        ElseIf Trim(txtFatPercentageValue.Text) = "" Then
+            labPersonFatPercentage.Text = ""
+            updatePersonResult()
         End If
         eventArgs.Cancel = Cancel
     End Sub
@@ -324,8 +327,8 @@ Friend Class frmGlucoseCalculator
         eventArgs.Cancel = Cancel
     End Sub
     Private Sub HeightTextBoxValue_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles HeightTextBoxValue.TextChanged
-        ' Clearing the box does not reset vHeight or labPersonHeight, so the last numeric height
-        ' stays in use.
+        ' Clearing the box clears labPersonHeight, so the results that use the height are
+        ' blanked.
         If Not String.IsNullOrEmpty(HeightTextBoxValue.Text) And IsNumeric(HeightTextBoxValue.Text) Then
             vHeightCm = HeightTextBoxValue.Text
             ' Converts centimetres to metres. For example, 175 gives 1.75.
@@ -334,6 +337,9 @@ Friend Class frmGlucoseCalculator
             labPersonHeight.Text = vHeight
             updatePersonResult()
 
+        ElseIf Trim(HeightTextBoxValue.Text) = "" Then
+            labPersonHeight.Text = ""
+            updatePersonResult()
         End If
     End Sub
 
