@@ -11,15 +11,15 @@ Public Class frmHelp
     Private Sub frmHelp_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = frmMain
         AboutButton.Image = ImageListHelp.Images(2)
+        DisplayAboutInfo()
 
     End Sub
 
     ''' <summary>
-    ''' Activated fires each time the form regains focus, so the about panel is rebuilt and shown
-    ''' over the browser every time.
+    ''' Activated fires each time the form regains focus; the about panel is shown once at load,
+    ''' not on every activation.
     ''' </summary>
     Private Sub frmHelp_Activate(sender As Object, e As EventArgs) Handles Me.Activated
-        DisplayAboutInfo()
         Me.Dock = DockStyle.Fill
 
     End Sub
@@ -77,9 +77,9 @@ Public Class frmHelp
 
     Private Sub TroubleshootingButton_Click(sender As Object, e As EventArgs) Handles TroubleshootingButton.Click
         Try
-            ' A relative name is resolved against the current working directory, not
-            ' Application.StartupPath. The shell opens it with the associated viewer.
-            System.Diagnostics.Process.Start("Troubleshooting.pdf")
+            ' The name is resolved against Application.StartupPath, not the current working
+            ' directory. The shell opens it with the associated viewer.
+            System.Diagnostics.Process.Start(Application.StartupPath + "\Troubleshooting.pdf")
         Catch ex As Exception
             MsgBox("Error launching document in Acrobat: " & ex.Message)
         End Try
@@ -87,7 +87,7 @@ Public Class frmHelp
 
     Private Sub HelpRequestButton_Click(sender As Object, e As EventArgs) Handles HelpRequestButton.Click
         Try
-            System.Diagnostics.Process.Start("Help request form.pdf")
+            System.Diagnostics.Process.Start(Application.StartupPath + "\Help request form.pdf")
         Catch ex As Exception
             MsgBox("Error launching document in Acrobat: " & ex.Message)
         End Try
