@@ -40,9 +40,10 @@ Partial Friend Class frmMain
     Private Sub Toolbar1_ButtonClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MainHelpBtn.Click, MainClientBtn.Click, MainTestBtn.Click, MainResultsBtn.Click
         Dim clickedItem As System.Windows.Forms.ToolStripItem = CType(eventSender, System.Windows.Forms.ToolStripItem)
         ' LockWindowUpdate stops this window from repainting while child forms are shown and
-        ' activated. Only one window can be locked at a time, so every exit path must release it
-        ' with LockWindowUpdate(0), including each early Exit Sub below.
+        ' activated. Only one window can be locked at a time, so the Finally releases it with
+        ' LockWindowUpdate(0) on every exit path, including each early Exit Sub below.
         LockWindowUpdate(Me.Handle.ToInt32)
+        Try
         ' Buttons are told apart by their Text, so changing a button caption breaks this dispatch.
         Select Case clickedItem.Text
             Case "Client"
@@ -54,19 +55,16 @@ Partial Friend Class frmMain
             Case "Test"
                 ' With no client row selected, the button does nothing and shows no message.
                 If frmClient.ClientDataGridView.CurrentRow Is Nothing Then
-                    LockWindowUpdate(0)
                     Exit Sub
                 End If
                 If frmClient.WeightTextBox.Text = "" Then
                     MsgBox("Please enter Client's Weight!", vbInformation)
                     frmClient.Activate()
-                    LockWindowUpdate(0)
                     Exit Sub
                 End If
-                If frmClient.HeightTextBox.Text = 0 Then
+                If Val(frmClient.HeightTextBox.Text) = 0 Then
                     MsgBox("Please enter Client's Height!", vbInformation)
                     frmClient.Activate()
-                    LockWindowUpdate(0)
                     Exit Sub
                 End If
                 'initialise test weight
@@ -88,19 +86,16 @@ Partial Friend Class frmMain
                 Call frmWaiting.Hide()
             Case "Results"
                 If frmClient.ClientDataGridView.CurrentRow Is Nothing Then
-                    LockWindowUpdate(0)
                     Exit Sub
                 End If
-                If frmClient.HeightTextBox.Text = 0 Then
+                If Val(frmClient.HeightTextBox.Text) = 0 Then
                     MsgBox("Please enter Client's Height!", vbInformation)
                     frmClient.Activate()
-                    LockWindowUpdate(0)
                     Exit Sub
                 End If
                 If frmClient.WeightTextBox.Text = "" Then
                     MsgBox("Please enter Client's Weight!", vbInformation)
                     frmClient.Activate()
-                    LockWindowUpdate(0)
                     Exit Sub
                 End If
 
@@ -118,10 +113,11 @@ Partial Friend Class frmMain
             Case "Help"
                 frmHelp.Show()
                 frmHelp.Activate()
-                LockWindowUpdate(0)
                 Exit Sub
         End Select
-        LockWindowUpdate(0)
+        Finally
+            LockWindowUpdate(0)
+        End Try
     End Sub
 
     ''' <summary>
