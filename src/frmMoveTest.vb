@@ -3,7 +3,7 @@ Public Class frmMoveTest
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Dim sqlStr As String
         Dim cnStr As String
-        Dim cn As OleDb.OleDbConnection
+        Dim cn As OleDb.OleDbConnection = Nothing
         Dim ToClientId As String
 
         ToClientId = CStr(ClientDataGridView.CurrentRow.Cells.Item("MoveTestClientIDColumn").Value)
@@ -24,6 +24,7 @@ Public Class frmMoveTest
             cmd.Transaction.Commit()
             cn.Close()
         Catch ex As Exception
+            If cn IsNot Nothing Then cn.Close()
             MessageBox.Show("Failed to move test." & vbCrLf & ex.Message)
             Exit Sub
         End Try
@@ -57,6 +58,8 @@ Public Class frmMoveTest
         MoveToSName = CStr(ClientDataGridView.CurrentRow.Cells("SNameDataGridViewTextBoxColumn").Value)
         ' The destination comes from the hidden ClientId column.
         If ClientDataGridView.CurrentRow.Cells.Item("MoveTestClientIdColumn").Value = frmClient.ClientIdTextBox.Text Then
+            OK_Button.Enabled = False
+            MoveTestReadyLabel.Text = "No destination client selected"
             MsgBox("From and To Clients are the same")
         Else
             MoveTestReadyLabel.Text = "Move To " + MoveToFName + " " + MoveToSName + "?"
