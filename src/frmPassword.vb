@@ -1,7 +1,7 @@
 Public Class frmPassword
 
     Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
-        Dim resetpw As String = "Emergency"
+        Dim resetpw As String = My.Settings.PasswordResetWord
 
         Me.PasswordsTableAdapter.Fill(Me.ZenlerexDataSet.Passwords)
 

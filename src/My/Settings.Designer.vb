@@ -52,6 +52,15 @@ Namespace My
                 Return CType(Me("zenlerexConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Emergency")>  _
+        Public ReadOnly Property PasswordResetWord() As String
+            Get
+                Return CType(Me("PasswordResetWord"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
