@@ -27,9 +27,11 @@ Partial Friend Class frmRQCalculator
 	End Sub
 	
 	Private Sub txtRQ_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtRQ.TextChanged
-        ' Calling the validator directly refreshes the results on every keystroke; the Cancel flag
-        ' it sets is discarded here.
-        txtRQ_Validating(txtRQ, New CancelEventArgs(False))
+        ' Calling the validator directly refreshes the results on every keystroke that leaves a
+        ' number in the box; the Cancel flag it sets is discarded here.
+        If IsNumeric(txtRQ.Text) Then
+            txtRQ_Validating(txtRQ, New CancelEventArgs(False))
+        End If
 	End Sub
 
     Private Sub txtRQ_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles txtRQ.KeyPress
