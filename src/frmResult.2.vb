@@ -89,15 +89,15 @@ Partial Class frmResult
             txtRQS.Text = RQ
             txtRQSR.Text = "High"
         End If
-        If RQ >= 0.81 And RQ <= 0.85 Then
+        If RQ > 0.8 And RQ <= 0.85 Then
             txtRQS.Text = RQ
             txtRQSR.Text = "Above Average"
         End If
-        If RQ >= 0.86 And RQ <= 0.9 Then
+        If RQ > 0.85 And RQ <= 0.9 Then
             txtRQS.Text = RQ
             txtRQSR.Text = "Average"
         End If
-        If RQ >= 0.91 And RQ <= 0.95 Then
+        If RQ > 0.9 And RQ <= 0.95 Then
             txtRQS.Text = RQ
             txtRQSR.Text = "Below Average"
         End If
@@ -108,20 +108,20 @@ Partial Class frmResult
         lblOA.Text = "Oxygen Availability (FEO2) : " & FEO2.ToString("F2") & " %"
         lbl = lblOA
         txtFEO2.Text = FEO2
-        ' Lower exhaled oxygen rates higher, from High below 15 down to Poor above 18.01.
+        ' Lower exhaled oxygen rates higher, from High below 15 down to Poor above 18.
         If FEO2 < 15 Then
             txtOA.Text = "High"
         End If
-        If FEO2 >= 15.01 And FEO2 <= 16 Then
+        If FEO2 >= 15 And FEO2 <= 16 Then
             txtOA.Text = "Above Average"
         End If
-        If FEO2 >= 16.01 And FEO2 <= 17 Then
+        If FEO2 > 16 And FEO2 <= 17 Then
             txtOA.Text = "Average"
         End If
-        If FEO2 >= 17.01 And FEO2 <= 18 Then
+        If FEO2 > 17 And FEO2 <= 18 Then
             txtOA.Text = "Below Average"
         End If
-        If FEO2 > 18.01 Then
+        If FEO2 > 18 Then
             txtOA.Text = "Poor"
         End If
 
@@ -129,17 +129,17 @@ Partial Class frmResult
         lbl = lblCDP
         txtFECO2.Text = FEco2
         ' Carbon dioxide is Poor at both ends (3 or less, or above 5), and the best band is
-        ' 4.51–5.
+        ' above 4.5 up to 5.
         If FEco2 <= 3 Then
             txtCDP.Text = "Poor"
         End If
-        If FEco2 >= 3.01 And FEco2 <= 3.5 Then
+        If FEco2 > 3 And FEco2 <= 3.5 Then
             txtCDP.Text = "Below Average"
         End If
-        If FEco2 >= 3.51 And FEco2 <= 4.5 Then
+        If FEco2 > 3.5 And FEco2 <= 4.5 Then
             txtCDP.Text = "Average"
         End If
-        If FEco2 >= 4.51 And FEco2 <= 5 Then
+        If FEco2 > 4.5 And FEco2 <= 5 Then
             txtCDP.Text = "Above Average"
         End If
         If FEco2 > 5 Then
@@ -153,10 +153,10 @@ Partial Class frmResult
         If BR < 3 Then
             txtBR.Text = "Poor"
         End If
-        If BR >= 3 And BR <= 4 Then
+        If BR >= 3 And BR < 5 Then
             txtBR.Text = "Below Average"
         End If
-        If BR >= 5 And BR <= 15 Then
+        If BR >= 5 And BR < 16 Then
             txtBR.Text = "Average"
         End If
         If BR >= 16 And BR <= 20 Then
