@@ -33,8 +33,8 @@ Partial Friend Class frmResult
             Dim TestIDToDelete As String = TestDataGridView.CurrentRow.Cells("ResultTestIdCol").Value
             cnstring = My.Settings.zenlerexConnectionString
 
+            Dim Connect As New OleDb.OleDbConnection(cnstring)
             Try
-                Dim Connect As New OleDb.OleDbConnection(cnstring)
                 Connect.Open()
 
                 ' Delete the measurements first ..
@@ -44,21 +44,23 @@ Partial Friend Class frmResult
                 ' ignored.
                 DeleteCmd.Parameters.AddWithValue("@TestID", TestIDToDelete)
                 Dim DataA As New OleDb.OleDbDataAdapter(DeleteCmd)
-                DeleteCmd.Transaction = Connect.BeginTransaction()
+                Dim DeleteTrans As OleDb.OleDbTransaction = Connect.BeginTransaction()
+                DeleteCmd.Transaction = DeleteTrans
                 DeleteCmd.ExecuteNonQuery()
-                DeleteCmd.Transaction.Commit()
                 ' .. now the test
                 sqlstring = "DELETE FROM Test WHERE TestID = ?"
                 DeleteCmd = New OleDb.OleDbCommand(sqlstring, Connect)
                 DeleteCmd.Parameters.AddWithValue("@TestID", TestIDToDelete)
                 DataA = New OleDb.OleDbDataAdapter(DeleteCmd)
-                DeleteCmd.Transaction = Connect.BeginTransaction()
+                DeleteCmd.Transaction = DeleteTrans
                 DeleteCmd.ExecuteNonQuery()
                 DeleteCmd.Transaction.Commit()
 
                 Connect.Close()
 
             Catch ex As Exception
+                ' Closing the connection also rolls back any pending transaction.
+                Connect.Close()
                 MessageBox.Show("Failed to delete test." & vbCrLf & ex.Message)
                 ' Leaving here skips the grid refresh and leaves DialogResult unset, so the form
                 ' stays open showing the run.
