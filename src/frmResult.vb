@@ -70,13 +70,15 @@ Partial Friend Class frmResult
 
     Public Sub selectByTestId(ByVal testId As String)
         Dim row As Integer
+        Dim targetRow As Integer = TestDataGridView.RowCount - 1
         TestDataGridView.ClearSelection()
         For row = 0 To TestDataGridView.RowCount - 1
             If TestDataGridView.Rows(row).Cells("ResultTestIdCol").Value = testId Then
                 TestDataGridView.Rows(row).Cells("ResultPractitionerCol").Selected = True
+                targetRow = row
             End If
         Next row
-        TestDataGridView.CurrentCell = TestDataGridView(2, TestDataGridView.RowCount - 1)
+        TestDataGridView.CurrentCell = TestDataGridView(2, targetRow)
         TestDataGridView.CurrentCell.Selected = True
         TestDataGridView_CellClick(Nothing, Nothing)
     End Sub
