@@ -385,13 +385,20 @@ Partial Friend Class frmTest
                             TempCount += 1
                         Case &H7000 'status (28672)
                         Case &HF000
-                        ' An unknown tag restarts the USB link and re-enters this method, which
+                        ' An unknown tag restarts the USB link and the transmission, and
                         ' resets all counters.
                         Case Else   'unknown data, reconnect
                             stopZenlerexTransmission(lngHandle)
                             stopUSBConnection()
                             establishUSBConnection((combMachines.Text), lngHandle)
-                            StartTransmission()
+                            TempCount = 0
+                            HumidCount = 0
+                            CO2Count = 0
+                            O2Count = 0
+                            FlowCount = 0
+                            BarPressCount = 0
+                            tecoflag = False
+                            retval = startZenlerexTransmission(lngHandle)
                     End Select
 
                 End If
@@ -501,10 +508,10 @@ Partial Friend Class frmTest
             If numO2PerBreath >= 32789 Then
                 numO2PerBreath = 0
             End If
-            ' In test mode the index is incremented before the write, unlike saveCO2Value.
-            numO2PerBreath += 1
+            ' In test mode the index is incremented after the write, as in saveCO2Value.
             ReDim Preserve O2ValPerBreath(numO2PerBreath)
             O2ValPerBreath(numO2PerBreath) = newVal
+            numO2PerBreath += 1
         ElseIf startType = False Then
             If numO2PerBreath > O2ValPerBreath.GetUpperBound(0) Then
                 numO2PerBreath = 0

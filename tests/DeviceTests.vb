@@ -77,7 +77,8 @@ Public Class DeviceTests
         Dim breaths = data.ZenleRexMeasurements.Rows.Cast(Of DataRow)().Where(Function(m) m("TestId").ToString() = saved("TestId").ToString()).ToList()
         Assert.InRange(breaths.Count, 2, 20)
         For Each breath In breaths
-            Assert.InRange(CDbl(breath("FEO2")), 17.0, 17.05)
+            ' the mean of the breath's own O2 readings: the file's 17.04 %
+            Assert.Equal(17.04, CDbl(breath("FEO2")), 3)
             Assert.InRange(CDbl(breath("FECO2")), 3.49, 3.51)
             Assert.InRange(CDbl(breath("RQ")), 0.84, 0.86)
             Assert.InRange(CDbl(breath("RR")), 11.0, 13.0)
