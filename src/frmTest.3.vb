@@ -176,8 +176,8 @@ Partial Friend Class frmTest
             ReDim Preserve CreditCode(NumLines)
 
             CreditText(NumLines) = Mid(sTextIn, iLastLine, iNextLine - iLastLine)
-            ' An alignment tag is removed here, and a line without one keeps the previous line's
-            ' alignment.
+            ' An alignment tag is removed here and sets the line's alignment, and a line without
+            ' one keeps the previous line's alignment.
             If Not StripCode(CreditText(NumLines), "<AL>") Then
                 If Not StripCode(CreditText(NumLines), "<AC>") Then
                     If Not StripCode(CreditText(NumLines), "<AR>") Then
@@ -185,8 +185,14 @@ Partial Friend Class frmTest
                         If NumLines > 0 Then
                             CreditCode(NumLines).acAlignment = CreditCode(NumLines - 1).acAlignment
                         End If
+                    Else
+                        CreditCode(NumLines).acAlignment = System.Drawing.ContentAlignment.TopRight
                     End If
+                Else
+                    CreditCode(NumLines).acAlignment = System.Drawing.ContentAlignment.TopCenter
                 End If
+            Else
+                CreditCode(NumLines).acAlignment = System.Drawing.ContentAlignment.TopLeft
             End If
 
             If NumLines > 0 Then
@@ -220,7 +226,7 @@ Partial Friend Class frmTest
             iNextLine = InStr(iLastLine, sTextIn, vbCrLf)
 
             ' Lets the loop take one more pass for text after the last CRLF.
-            If iNextLine = 0 And iLastLine < Len(sTextIn) Then iNextLine = Len(sTextIn)
+            If iNextLine = 0 And iLastLine <= Len(sTextIn) Then iNextLine = Len(sTextIn) + 1
         Loop
 	End Sub
 	
