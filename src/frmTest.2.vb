@@ -447,6 +447,9 @@ Partial Friend Class frmTest
     End Sub
 
     Private Sub EnableMainToolbarButtons(enable As Boolean)
+        ' The main toolbar is disabled from autocalibration until the test is saved, cancelled or
+        ' has failed.
+        testInProgress = Not enable
         frmMain.Toolbar1.Items("MainClientBtn").Enabled = enable
         frmMain.Toolbar1.Items("MainTestBtn").Enabled = enable
         frmMain.Toolbar1.Items("MainResultsBtn").Enabled = enable

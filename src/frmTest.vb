@@ -6,6 +6,8 @@ Imports Microsoft.VisualBasic.Compatibility
 Partial Friend Class frmTest
     Inherits System.Windows.Forms.Form
 
+    Private testInProgress As Boolean = False
+
     Private Sub SetButtons(ByVal state As TestStateEnum)
 
         ' A state not listed here leaves every button as it was.
@@ -663,9 +665,11 @@ Partial Friend Class frmTest
         'Make panel fill form
         Me.Dock = System.Windows.Forms.DockStyle.Fill
 
-        ' Activated is raised every time the form regains focus. This handler therefore resets the
-        ' screen to the anthropometric state and adds a new test row with a new TestId on each
-        ' activation.
+        ' Activated is raised every time the form regains focus. The reset to the anthropometric
+        ' state and the new test row with a new TestId are therefore skipped while a test is in
+        ' progress.
+        If testInProgress Then Exit Sub
+
         TestState = TestStateEnum.COLLECTANTHROPOMETRIC
         SetButtons(TestState)
 

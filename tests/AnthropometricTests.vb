@@ -53,6 +53,9 @@ Public Class AnthropometricTests
         ' A breath is complete every 5 seconds after the first 10; Mono's grid shows blank rows after two.
         Dim breaths = DirectCast(test, zenlerex.frmTest).ZenleRexMeasurementsBindingSource
         Assert.NotNull(WaitFor(Function() If(OnUi(test, Function() breaths.Count) >= 2, test, Nothing), 60))
+        ' Coming back to the window mid-test (its Activated, as a window manager raises it) leaves the test running.
+        OnUi(test, Sub() GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(test, {EventArgs.Empty}))
+        Assert.True(OnUi(test, Function() FindItem(test, "TestStopBtn").Enabled), "Activated must not restart a running test")
 
         Click(test, "TestStopBtn")
         Click(WaitForForm("frmAreYouSure"), "AreYouSureNobtn")
