@@ -37,7 +37,7 @@ Module modDecBinConversion
         End If
 
         valuebinaryIp = DecimalToBinary(valueIntPart) 'Obtains the binary value for the integer part of the number
-        valuebinaryFp = DecimalToBinary2(valueFracPart) 'Obtains the binary value for the fraction part of the number
+        valuebinaryFp = DecimalToBinary2((valueFracPart)) 'Obtains the binary value for the fraction part of the number
 
         valueRemainder = InStr(1, valuebinaryIp, "1", CompareMethod.Text) 'Finds the location of the first 1 in the binary representation of integer part
 

@@ -88,6 +88,13 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
+    Public Sub ConstantsGoToTheEepromAsSinglePrecisionBitsAlsoWithAnIntegerPartOfOne()
+        ' 1.5 has an integer part of 1 and a fraction that is exact in binary: exponent 127, fraction 1000...
+        Dim expected = Convert.ToString(BitConverter.ToInt32(BitConverter.GetBytes(1.5F), 0), 2).PadLeft(32, "0"c)
+        Assert.Equal(expected, zenlerex.modDecBinConversion.ConvertDecToBin("1.5"))
+    End Sub
+
+    <Fact>
     Public Sub FlowCalibrationWritesTheConstantFoundFromTwoStrokes()
         AttachDevice("device-flow.txt")
         Dim main = StartAndLogIn()
