@@ -475,7 +475,7 @@ Module modFunction
             Case 194
                 ConvertCountry = "Portugal"
             Case 195
-                ConvertCountry = "Puerto"
+                ConvertCountry = "Puerto Rico"
             Case 196
                 ConvertCountry = "Qatar"
             Case 197
@@ -671,7 +671,7 @@ Module modFunction
                 Case 83
                     getGlucose = 44.9
                 Case 84
-                    getGlucose = 46.6
+                    getGlucose = 48.3
                 Case 85
                     getGlucose = 51.7
                 Case 86
