@@ -390,7 +390,7 @@ ErrorExit:
 		Dim personHeightSQInMetres As Object
 		personHeightSQInMetres = CDbl(personHeightInMetres) * CDbl(personHeightInMetres)
 
-		If Not (IsNothing(personWeight)) And Not (IsNothing(personHeightSQInMetres)) And IsNumeric(personWeight) And IsNumeric(personHeightSQInMetres) And CDbl(personWeight) > 0 And CDbl(personHeightSQInMetres) > 0 Then
+		If Not (IsNothing(personWeight)) AndAlso Not (IsNothing(personHeightSQInMetres)) AndAlso IsNumeric(personWeight) AndAlso IsNumeric(personHeightSQInMetres) AndAlso CDbl(personWeight) > 0 AndAlso CDbl(personHeightSQInMetres) > 0 Then
 			calculateBMI = Math.Round(personWeight / personHeightSQInMetres, 0)
 		Else
 			calculateBMI = 0
@@ -522,7 +522,7 @@ ErrorExit:
 			' ms left. If bHundreds is set, hundreds = Int(45.6 + 0.5) = 46. If not, 456 becomes
 			' 4560 and hundreds = 456.
 			If modMaths.bHundreds Then      'bHundreds
-				If lMs < 100 Then lMs = lMs * 10
+				' lMs / 10 below already gives hundredths, so no scaling is needed here
 			Else
 				If lMs < 1000 Then lMs = lMs * 10
 			End If
@@ -541,7 +541,7 @@ ErrorExit:
 	End Sub
 
 	Public Function mbar2mmHg(ByVal bar As Double) As Double
-		Return bar * 1.33322
+		Return bar / 1.33322
 	End Function
 
 	''' <summary>
