@@ -24,7 +24,7 @@ Module modMicrochip
             If FT_GetNumDevices(NumDevs, Nothing, FT_LIST_NUMBER_ONLY) = FT_OK Then
 
                 For i = 0 To NumDevs - 1
-                    If FT_ListDevices(0, lBuffer, FT_LIST_BY_INDEX Or FT_OPEN_BY_DESCRIPTION) = FT_OK Then
+                    If FT_ListDevices(i, lBuffer, FT_LIST_BY_INDEX Or FT_OPEN_BY_DESCRIPTION) = FT_OK Then
                         Dim asciiEnc As New System.Text.ASCIIEncoding
                         ' The whole buffer is decoded, so the description keeps its trailing NUL
                         ' characters; Contains still matches.
