@@ -477,10 +477,10 @@ Module modReport
             anthroData = anthroData & "<tr><td>Date</td><td><center>" & _
                 zenlerex.frmAnthropometric.InitialDateLabel.Text & "</td>"
         End If
-        ' The current date is the first 10 characters of the test's date-time value converted to
-        ' text under the current culture. With a dd/MM/yyyy short date, that is exactly the date.
+        ' The current date is the date part of the test's date-time value, written as dd/MM/yyyy
+        ' like the initial and previous dates.
         anthroData = anthroData & "<td><center>" & zenlerex.frmAnthropometric.PreviousDateLabel.Text & _
-                                "</td><td><center>" & Microsoft.VisualBasic.Left$(zenlerex.frmResult.TestDataGridView.CurrentRow.Cells("ResultDateTimeCol").Value, 10) & "</td></tr>"
+                                "</td><td><center>" & CDate(zenlerex.frmResult.TestDataGridView.CurrentRow.Cells("ResultDateTimeCol").Value).ToString("dd/MM/yyyy") & "</td></tr>"
 
         ' The Time row repeats the date-label check, so Date and Time show "None recorded"
         ' together.
@@ -490,10 +490,10 @@ Module modReport
             anthroData = anthroData & "<tr><td>Time</td><td><center>" & _
                 zenlerex.frmAnthropometric.InitialTimeLabel.Text & "</td>"
         End If
-        ' These are the last 11 characters of the same text. With a 12-hour time such as 09:30:00
-        ' AM, that is exactly the time.
+        ' This is the time part of the same value, written as hh:mm:ss tt like the initial and
+        ' previous times.
         anthroData = anthroData & "<td><center>" & zenlerex.frmAnthropometric.PreviousTimeLabel.Text & _
-                           "</td><td><center>" & Microsoft.VisualBasic.Right$(zenlerex.frmResult.TestDataGridView.CurrentRow.Cells("ResultDateTimeCol").Value, 11) & "</td></tr>"
+                           "</td><td><center>" & CDate(zenlerex.frmResult.TestDataGridView.CurrentRow.Cells("ResultDateTimeCol").Value).ToString("hh:mm:ss tt") & "</td></tr>"
 
 
         ' The Initial and Previous cells are copied from their labels unchanged. Only the Current
@@ -2962,7 +2962,7 @@ Module modReport
                 Case 83
                     GLUCOSEInt = 44.9 '44.9%
                 Case 84
-                    GLUCOSEInt = 46.6 '46.6%
+                    GLUCOSEInt = 48.3 '48.3%
                 Case 85
                     GLUCOSEInt = 51.7 '51.7%
                 Case 86

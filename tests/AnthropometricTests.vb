@@ -131,8 +131,8 @@ Public Class AnthropometricTests
                                   End Function)
 
         Dim table = report.Substring(report.IndexOf("<h2>Anthropometric Data</h2>"))
-        Assert.Contains("<tr><td>Date</td><td><center>05/01/2024</td><td><center>06/02/2024</td>", table)
-        Assert.Contains("<tr><td>Time</td><td><center>02:30:00 PM</td><td><center>10:00:00 AM</td>", table)
+        Assert.Contains("<tr><td>Date</td><td><center>05/01/2024</td><td><center>06/02/2024</td><td><center>02/03/2024</td></tr>", table)
+        Assert.Contains("<tr><td>Time</td><td><center>02:30:00 PM</td><td><center>10:00:00 AM</td><td><center>09:15:00 AM</td></tr>", table)
         Assert.Contains("<tr><td>Weight (kg)</td><td><center>90</td><td><center>85</td><td><center>80</td></tr>", table)
         Assert.Contains("<tr><td>Waist Circumference</td><td><center>-</td><td><center>-</td><td><center>-</td></tr>", table)
     End Sub
