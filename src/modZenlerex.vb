@@ -21,7 +21,7 @@ Module modZenlerex
         ' reconfigured and the function returns True.
         If FT_GetStatus(lngHandle, lngRx, lngTx, lngEventStatus) <> 0 Then
             lngStatus = FT_OpenEx(machineID, 2, lngHandle)
-            'Open the unique serial number (machineID for EVK)
+            'Open by description: machineID is the description listed in combMachines
             If (lngStatus <> 0) Then
                 MsgBox("Error opening connection to ZenleRex Machine.  Error Code: " + lngStatus.ToString)
                 establishUSBConnection = False
@@ -31,6 +31,7 @@ Module modZenlerex
             lngStatus = FT_SetBaudRate(lngHandle, ZenlerexBaudRate)
             If (lngStatus <> 0) Then
                 MsgBox("Error setting baud rate.  Error Code: " + lngStatus.ToString)
+                FT_Close(lngHandle)
                 establishUSBConnection = False
                 Exit Function
             End If
@@ -39,6 +40,7 @@ Module modZenlerex
             lngStatus = FT_SetDataCharacteristics(lngHandle, 8, 0, 0)
             If (lngStatus <> 0) Then
                 MsgBox("Error configuring Zenlerex connection.  Error Code: " + lngStatus.ToString)
+                FT_Close(lngHandle)
                 establishUSBConnection = False
                 Exit Function
             End If
@@ -47,6 +49,7 @@ Module modZenlerex
             lngStatus = FT_SetFlowControl(lngHandle, 0, 0, 0)
             If (lngStatus <> 0) Then
                 MsgBox("Error configuring Zenlerex connection.  Error Code: " + lngStatus.ToString)
+                FT_Close(lngHandle)
                 establishUSBConnection = False
                 Exit Function
             End If
@@ -54,6 +57,7 @@ Module modZenlerex
             lngStatus = FT_SetTimeouts(lngHandle, 300, 300)
             If (lngStatus <> 0) Then
                 MsgBox("Error configuring Zenlerex connection.  Error Code: " + lngStatus.ToString)
+                FT_Close(lngHandle)
                 establishUSBConnection = False
                 Exit Function
             End If
