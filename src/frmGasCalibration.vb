@@ -119,7 +119,7 @@ Friend Class frmGasCalibration
     Private Function detectMachine() As Boolean
         Dim i As Integer
         Dim strBuffer(256) As String
-        Dim ekg As Object
+        Dim deviceIndex As Object
         Dim EventCt As Integer
         Dim TxBytes As Integer
         Dim RxBytes As Integer
@@ -149,8 +149,8 @@ Friend Class frmGasCalibration
 
 
         Me.combMachines.Items.Clear()
-        For ekg = 0 To i - 1
-            If modFTDICHIP.FT_ListDevices(CInt(ekg), Buf, &H40000002) <> 0 Then
+        For deviceIndex = 0 To i - 1
+            If modFTDICHIP.FT_ListDevices(CInt(deviceIndex), Buf, FT_LIST_BY_INDEX Or FT_OPEN_BY_DESCRIPTION) <> 0 Then
                 detectMachine = False
                 Exit Function
             Else
@@ -161,7 +161,7 @@ Friend Class frmGasCalibration
                 detectMachine = True
                 Me.combMachines.Items.Add(StrSerialNumber)
             End If
-        Next ekg
+        Next deviceIndex
         If Me.combMachines.Items.Count > 0 Then Me.combMachines.SelectedIndex = 0
     End Function
     Private Sub cmdPumpOff_Click()

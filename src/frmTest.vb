@@ -387,7 +387,7 @@ Partial Friend Class frmTest
 
                     ' If listing fails partway through, the combo box keeps the entries added so
                     ' far.
-                    intFTstatus = FT_ListDevices(CInt(i), strDeviceSerialByte, &H40000002)
+                    intFTstatus = FT_ListDevices(CInt(i), strDeviceSerialByte, FT_LIST_BY_INDEX Or FT_OPEN_BY_DESCRIPTION)
 
                     If intFTstatus <> FT_OK Then                                                'FTDI chip functional
                         boolStatus = False

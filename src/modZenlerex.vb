@@ -20,7 +20,7 @@ Module modZenlerex
         ' FT_GetStatus returns 0 on a handle that is already open; in that case nothing is
         ' reconfigured and the function returns True.
         If FT_GetStatus(lngHandle, lngRx, lngTx, lngEventStatus) <> 0 Then
-            lngStatus = FT_OpenEx(machineID, 2, lngHandle)
+            lngStatus = FT_OpenEx(machineID, FT_OPEN_BY_DESCRIPTION, lngHandle)
             'Open by description: machineID is the description listed in combMachines
             If (lngStatus <> 0) Then
                 MsgBox("Error opening connection to ZenleRex Machine.  Error Code: " + lngStatus.ToString)
