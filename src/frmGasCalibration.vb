@@ -135,7 +135,7 @@ Friend Class frmGasCalibration
         End If
 
         Dim Buf(256) As Byte
-        Dim StrSerialNumber As String
+        Dim StrDescription As String
         Dim encoding As System.Text.ASCIIEncoding
 
 
@@ -155,11 +155,11 @@ Friend Class frmGasCalibration
                 Exit Function
             Else
                 encoding = New System.Text.ASCIIEncoding()
-                ' The whole 257-byte buffer is decoded, so the serial string keeps any trailing
+                ' The whole 257-byte buffer is decoded, so the description keeps any trailing
                 ' null characters.
-                StrSerialNumber = encoding.GetString(Buf, 0, Buf.Length)
+                StrDescription = encoding.GetString(Buf, 0, Buf.Length)
                 detectMachine = True
-                Me.combMachines.Items.Add(StrSerialNumber)
+                Me.combMachines.Items.Add(StrDescription)
             End If
         Next deviceIndex
         If Me.combMachines.Items.Count > 0 Then Me.combMachines.SelectedIndex = 0

@@ -346,7 +346,7 @@ Partial Friend Class frmTest
         Dim intEventStatus As Integer
 
         Dim i As Object
-        Dim strDeviceSerialNumber As String
+        Dim strDeviceDescription As String
         Dim myASCIIEncoding As System.Text.ASCIIEncoding
 
 
@@ -363,14 +363,14 @@ Partial Friend Class frmTest
             boolStatus = True
         Else 'could not connect to the FTDI
 
-            Dim strDeviceSerialByte() As Byte
+            Dim strDeviceDescriptionByte() As Byte
 
-            ReDim strDeviceSerialByte(256)
+            ReDim strDeviceDescriptionByte(256)
 
             Dim dummy As String = Nothing
 
             'find the number of devices attached
-            intFTstatus = FT_GetNumDevices(intDevicesConnected, dummy, &H80000000)
+            intFTstatus = FT_GetNumDevices(intDevicesConnected, dummy, FT_LIST_NUMBER_ONLY)
 
             ' Exit Function returns the default False.
             If intFTstatus <> FT_OK Then                                                'FTDI chip functional
@@ -381,13 +381,13 @@ Partial Friend Class frmTest
 
                 combMachines.Items.Clear()
 
-                'get the serial number of each device attached
+                'get the description of each device attached
 
                 For i = 0 To intDevicesConnected - 1
 
                     ' If listing fails partway through, the combo box keeps the entries added so
                     ' far.
-                    intFTstatus = FT_ListDevices(CInt(i), strDeviceSerialByte, FT_LIST_BY_INDEX Or FT_OPEN_BY_DESCRIPTION)
+                    intFTstatus = FT_ListDevices(CInt(i), strDeviceDescriptionByte, FT_LIST_BY_INDEX Or FT_OPEN_BY_DESCRIPTION)
 
                     If intFTstatus <> FT_OK Then                                                'FTDI chip functional
                         boolStatus = False
@@ -396,12 +396,12 @@ Partial Friend Class frmTest
 
                     myASCIIEncoding = New System.Text.ASCIIEncoding() 'Create new encoding
 
-                    strDeviceSerialNumber = myASCIIEncoding.GetString(strDeviceSerialByte, 0, strDeviceSerialByte.Length) 'convert to string. Serial number for device at index i
+                    strDeviceDescription = myASCIIEncoding.GetString(strDeviceDescriptionByte, 0, strDeviceDescriptionByte.Length) 'convert to string. Description of the device at index i
 
                     boolStatus = True
 
-                    'add the devices serial number to the combo box
-                    combMachines.Items.Add(strDeviceSerialNumber)
+                    'add the device's description to the combo box
+                    combMachines.Items.Add(strDeviceDescription)
 
                 Next
 
