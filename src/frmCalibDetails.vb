@@ -53,39 +53,39 @@ Public Class frmCalibDetails
         End If
 
         Try
-        LabelCO2CalibDate.Text = "Calibration Date: " & ParseDateFromEeprom(readLCCDate(hComm))
-        LabelCO2ZeroPoint.Text = "Calibration Constant (Zero Point): " & readCO2CalibrationResult(hComm).ToString()
+            LabelCO2CalibDate.Text = "Calibration Date: " & ParseDateFromEeprom(readLCCDate(hComm))
+            LabelCO2ZeroPoint.Text = "Calibration Constant (Zero Point): " & readCO2CalibrationResult(hComm).ToString()
 
-        Try
-            ' An enum cast does not reject unlisted numbers, so those fall to Case Else as
-            ' "Unknown"; the Catch covers failures of the read itself.
-            calibMode = CType(readCO2CalibMethod(hComm), frmGasCalibration.CalibrationType)
-        Catch ex As Exception
-            calibMode = frmGasCalibration.CalibrationType.UnknownCalibration
-        End Try
+            Try
+                ' An enum cast does not reject unlisted numbers, so those fall to Case Else as
+                ' "Unknown"; the Catch covers failures of the read itself.
+                calibMode = CType(readCO2CalibMethod(hComm), frmGasCalibration.CalibrationType)
+            Catch ex As Exception
+                calibMode = frmGasCalibration.CalibrationType.UnknownCalibration
+            End Try
 
-        Select Case calibMode
-            Case frmGasCalibration.CalibrationType.ZeroPercentCalibration
-                stCalibMethod = "Calibrated in 0% CO2 (e.g. N2)"
-            Case frmGasCalibration.CalibrationType.AirCalibration
-                stCalibMethod = "Calibrated in fresh air"
-            Case frmGasCalibration.CalibrationType.FourPercentCalibration
-                stCalibMethod = "Calibrated in 4% CO2"
-            Case frmGasCalibration.CalibrationType.FivePercentCalibration
-                stCalibMethod = "Calibrated in 5% CO2"
-            Case Else
-                stCalibMethod = "Unknown"
-        End Select
+            Select Case calibMode
+                Case frmGasCalibration.CalibrationType.ZeroPercentCalibration
+                    stCalibMethod = "Calibrated in 0% CO2 (e.g. N2)"
+                Case frmGasCalibration.CalibrationType.AirCalibration
+                    stCalibMethod = "Calibrated in fresh air"
+                Case frmGasCalibration.CalibrationType.FourPercentCalibration
+                    stCalibMethod = "Calibrated in 4% CO2"
+                Case frmGasCalibration.CalibrationType.FivePercentCalibration
+                    stCalibMethod = "Calibrated in 5% CO2"
+                Case Else
+                    stCalibMethod = "Unknown"
+            End Select
 
-        LabelCO2CalibMethod.Text = "CO2 Calibration Technique: " + stCalibMethod
+            LabelCO2CalibMethod.Text = "CO2 Calibration Technique: " + stCalibMethod
 
-        LabelFlowSensor.Text = "Flow Sensor Calibration Value: " & readFlowConst(hComm).ToString()
+            LabelFlowSensor.Text = "Flow Sensor Calibration Value: " & readFlowConst(hComm).ToString()
 
-        LabelO2Sensor.Text = "O2 Sensor Autocalibration Constant: " & readO2CorrectionFactor(hComm).ToString()
-        LabelFactoryCalibration.Text = "Date of Last Factory Calibration: " & ParseDateFromEeprom(readLMCDate(hComm))
+            LabelO2Sensor.Text = "O2 Sensor Autocalibration Constant: " & readO2CorrectionFactor(hComm).ToString()
+            LabelFactoryCalibration.Text = "Date of Last Factory Calibration: " & ParseDateFromEeprom(readLMCDate(hComm))
 
-        LabelSerialNumber.Text = "Serial Number: " + readDeviceSerialNumber(hComm)
-        LabelManufactureDate.Text = "Manufacturing Date: " & ParseDateFromEeprom(readManufacturedDate(hComm))
+            LabelSerialNumber.Text = "Serial Number: " + readDeviceSerialNumber(hComm)
+            LabelManufactureDate.Text = "Manufacturing Date: " & ParseDateFromEeprom(readManufacturedDate(hComm))
 
         Finally
             ' Steering is switched off before the handle is released, the reverse of the opening

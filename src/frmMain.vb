@@ -44,77 +44,77 @@ Partial Friend Class frmMain
         ' LockWindowUpdate(0) on every exit path, including each early Exit Sub below.
         LockWindowUpdate(Me.Handle.ToInt32)
         Try
-        ' Buttons are told apart by their Text, so changing a button caption breaks this dispatch.
-        Select Case clickedItem.Text
-            Case "Client"
-                If InAdminMode = False Then
-                    AdminModeToolStripMenuItem.Enabled = True
-                End If
-                frmClient.Show()
-                frmClient.Activate()
-            Case "Test"
-                ' With no client row selected, the button does nothing and shows no message.
-                If frmClient.ClientDataGridView.CurrentRow Is Nothing Then
-                    Exit Sub
-                End If
-                If frmClient.WeightTextBox.Text = "" Then
-                    MsgBox("Please enter Client's Weight!", vbInformation)
+            ' Buttons are told apart by their Text, so changing a button caption breaks this dispatch.
+            Select Case clickedItem.Text
+                Case "Client"
+                    If InAdminMode = False Then
+                        AdminModeToolStripMenuItem.Enabled = True
+                    End If
+                    frmClient.Show()
                     frmClient.Activate()
+                Case "Test"
+                    ' With no client row selected, the button does nothing and shows no message.
+                    If frmClient.ClientDataGridView.CurrentRow Is Nothing Then
+                        Exit Sub
+                    End If
+                    If frmClient.WeightTextBox.Text = "" Then
+                        MsgBox("Please enter Client's Weight!", vbInformation)
+                        frmClient.Activate()
+                        Exit Sub
+                    End If
+                    If Val(frmClient.HeightTextBox.Text) = 0 Then
+                        MsgBox("Please enter Client's Height!", vbInformation)
+                        frmClient.Activate()
+                        Exit Sub
+                    End If
+                    'initialise test weight
+                    frmTest.txtWeight.Text = frmClient.WeightTextBox.Text
+
+                    ' Admin mode is blocked while a test is open. Client and Results re-enable it only
+                    ' when not already in admin mode, because in admin mode the item stays disabled
+                    ' and User Mode is the way back.
+                    AdminModeToolStripMenuItem.Enabled = False
+
+                    ' Refresh forces the waiting form to paint before the slower Show of the test form
+                    ' begins.
+                    Call frmWaiting.Show()
+                    Call frmWaiting.Refresh()
+
+                    frmTest.Show()
+                    frmTest.Activate()
+
+                    Call frmWaiting.Hide()
+                Case "Results"
+                    If frmClient.ClientDataGridView.CurrentRow Is Nothing Then
+                        Exit Sub
+                    End If
+                    If Val(frmClient.HeightTextBox.Text) = 0 Then
+                        MsgBox("Please enter Client's Height!", vbInformation)
+                        frmClient.Activate()
+                        Exit Sub
+                    End If
+                    If frmClient.WeightTextBox.Text = "" Then
+                        MsgBox("Please enter Client's Weight!", vbInformation)
+                        frmClient.Activate()
+                        Exit Sub
+                    End If
+
+                    If InAdminMode = False Then
+                        AdminModeToolStripMenuItem.Enabled = True
+                    End If
+
+                    Call frmWaiting.Show()
+                    Call frmWaiting.Refresh()
+
+                    frmResult.Show()
+                    frmResult.Activate()
+
+                    Call frmWaiting.Hide()
+                Case "Help"
+                    frmHelp.Show()
+                    frmHelp.Activate()
                     Exit Sub
-                End If
-                If Val(frmClient.HeightTextBox.Text) = 0 Then
-                    MsgBox("Please enter Client's Height!", vbInformation)
-                    frmClient.Activate()
-                    Exit Sub
-                End If
-                'initialise test weight
-                frmTest.txtWeight.Text = frmClient.WeightTextBox.Text
-
-                ' Admin mode is blocked while a test is open. Client and Results re-enable it only
-                ' when not already in admin mode, because in admin mode the item stays disabled
-                ' and User Mode is the way back.
-                AdminModeToolStripMenuItem.Enabled = False
-
-                ' Refresh forces the waiting form to paint before the slower Show of the test form
-                ' begins.
-                Call frmWaiting.Show()
-                Call frmWaiting.Refresh()
-
-                frmTest.Show()
-                frmTest.Activate()
-
-                Call frmWaiting.Hide()
-            Case "Results"
-                If frmClient.ClientDataGridView.CurrentRow Is Nothing Then
-                    Exit Sub
-                End If
-                If Val(frmClient.HeightTextBox.Text) = 0 Then
-                    MsgBox("Please enter Client's Height!", vbInformation)
-                    frmClient.Activate()
-                    Exit Sub
-                End If
-                If frmClient.WeightTextBox.Text = "" Then
-                    MsgBox("Please enter Client's Weight!", vbInformation)
-                    frmClient.Activate()
-                    Exit Sub
-                End If
-
-                If InAdminMode = False Then
-                    AdminModeToolStripMenuItem.Enabled = True
-                End If
-
-                Call frmWaiting.Show()
-                Call frmWaiting.Refresh()
-
-                frmResult.Show()
-                frmResult.Activate()
-
-                Call frmWaiting.Hide()
-            Case "Help"
-                frmHelp.Show()
-                frmHelp.Activate()
-                Exit Sub
-        End Select
+            End Select
         Finally
             LockWindowUpdate(0)
         End Try

@@ -54,7 +54,7 @@ Public Class AnthropometricTests
         Dim breaths = DirectCast(test, zenlerex.frmTest).ZenleRexMeasurementsBindingSource
         Assert.NotNull(WaitFor(Function() If(OnUi(test, Function() breaths.Count) >= 2, test, Nothing), 60))
         ' Coming back to the window mid-test (its Activated, as a window manager raises it) leaves the test running.
-        OnUi(test, Sub() GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(test, {EventArgs.Empty}))
+        RaiseActivated(test)
         Assert.True(OnUi(test, Function() FindItem(test, "TestStopBtn").Enabled), "Activated must not restart a running test")
 
         Click(test, "TestStopBtn")

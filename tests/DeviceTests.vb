@@ -118,7 +118,7 @@ Public Class DeviceTests
         PickMenu(main, Function(m) m.mnuGas)
         Dim gas = WaitForForm("frmGasCalibration")
         ' Under Xvfb no window manager activates the dialog: raise its Activated as one would.
-        OnUi(gas, Sub() GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(gas, {EventArgs.Empty}))
+        RaiseActivated(gas)
         Click(gas, "GasCalibStartBtn")
         ' The 300 s sampling and the 1 s pause count the ticks of the form's Timer1: raise them faster.
         Dim timer = DirectCast(gas, zenlerex.frmGasCalibration).Timer1

@@ -30,7 +30,7 @@ Public Class ReportTests
         Click(results, "ResultPrintPatientBtn")
         Dim letter = DirectCast(WaitForDialog("frmCoverLetter"), zenlerex.frmCoverLetter)
         ' Under Xvfb no window manager activates the dialog: raise its Activated as one would.
-        OnUi(letter, Sub() GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(letter, {EventArgs.Empty}))
+        RaiseActivated(letter)
         Assert.Equal("Print for Patient", OnUi(letter, Function() letter.Text))
         Dim html = IO.File.ReadAllText(letter.FILE_NAME)
         Assert.Contains("Resting Energy Report for", html)

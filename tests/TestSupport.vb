@@ -225,6 +225,11 @@ Friend Module TestSupport
         GC.WaitForPendingFinalizers()
     End Sub
 
+    ''' <summary>Raises the form's Activated, as a window manager does when the form gets the focus.</summary>
+    Sub RaiseActivated(f As Form)
+        OnUi(f, Sub() GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {EventArgs.Empty}))
+    End Sub
+
     ''' <summary>Picks an entry of the main window's menus, given by its field.</summary>
     Sub PickMenu(main As Form, pick As Func(Of zenlerex.frmMain, ToolStripItem))
         OnUiAsync(main, Sub() pick(DirectCast(main, zenlerex.frmMain)).PerformClick())
