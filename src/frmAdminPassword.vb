@@ -7,7 +7,7 @@ Public Class frmAdminPassword
 
         Me.PasswordsTableAdapter.Fill(Me.ZenlerexDataSet.Passwords)
 
-        If getMD5Hash(PasswordTextBox.Text) = PasswordsDataGridView.Rows(0).Cells(2).Value Then
+        If frmPassword.getPasswordHash(PasswordTextBox.Text, PasswordsDataGridView.Rows(0).Cells(2).Value) = PasswordsDataGridView.Rows(0).Cells(2).Value Then
             Me.DialogResult = Windows.Forms.DialogResult.Yes
         Else
             Me.DialogResult = Windows.Forms.DialogResult.No

@@ -1,14 +1,14 @@
 Public Class frmChangeAdminPassword
 
     Private Sub ChangeAdminPasswordOKbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeAdminPasswordOKbtn.Click
-        If frmPassword.getMD5Hash(OldPasswordTextBox.Text) <> ChangeAdminPasswordDataGridView.Rows(0).Cells(2).Value Then
+        If frmPassword.getPasswordHash(OldPasswordTextBox.Text, ChangeAdminPasswordDataGridView.Rows(0).Cells(2).Value) <> ChangeAdminPasswordDataGridView.Rows(0).Cells(2).Value Then
             MsgBox("Old Password incorrect")
         ElseIf Not (NewPassword1TextBox.Text = NewPassword2TextBox.Text) Then
             MsgBox("New Passwords must match")
         ElseIf NewPassword1TextBox.TextLength < 8 Then
             MsgBox("Password must have at least 8 characters")
         Else
-            ChangeAdminPasswordDataGridView.Rows(0).Cells(2).Value = frmPassword.getMD5Hash(NewPassword1TextBox.Text)
+            ChangeAdminPasswordDataGridView.Rows(0).Cells(2).Value = frmPassword.getPasswordHash(NewPassword1TextBox.Text)
             Me.Validate()
             Me.PasswordsBindingSource.EndEdit()
             Me.PasswordsTableAdapter.Update(Me.ZenlerexDataSet)

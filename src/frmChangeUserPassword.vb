@@ -1,7 +1,7 @@
 Public Class frmChangeUserPassword
 
     Private Sub ChangeUserPasswordOKbtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeUserPasswordOKbtn.Click                           '' Processes changing a user to a new User Password
-        If frmPassword.getMD5Hash(OldPasswordTextBox.Text) <> ChangeUserPasswordDataGridView.Rows(0).Cells(1).Value Then
+        If frmPassword.getPasswordHash(OldPasswordTextBox.Text, ChangeUserPasswordDataGridView.Rows(0).Cells(1).Value) <> ChangeUserPasswordDataGridView.Rows(0).Cells(1).Value Then
             MsgBox("Old Password incorrect")
 
         ElseIf NewPassword1TextBox.Text <> NewPassword2TextBox.Text Then
@@ -11,7 +11,7 @@ Public Class frmChangeUserPassword
             MsgBox("Password must have at least 8 characters")
 
         Else
-            ChangeUserPasswordDataGridView.Rows(0).Cells(1).Value = frmPassword.getMD5Hash(NewPassword1TextBox.Text)
+            ChangeUserPasswordDataGridView.Rows(0).Cells(1).Value = frmPassword.getPasswordHash(NewPassword1TextBox.Text)
             Validate()
             PasswordsBindingSource.EndEdit()
             PasswordsTableAdapter.Update(ZenlerexDataSet)

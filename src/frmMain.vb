@@ -198,6 +198,7 @@ Partial Friend Class frmMain
 
     Private Sub mnuChangePassword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeUserPasswordToolStripMenuItem.Click
         frmChangeUserPassword.ShowDialog(Me)
+        frmChangeUserPassword.Dispose() 'under Mono an undisposed dialog, or a message box it owns, fails in its finalizer when the program ends
     End Sub
 
     Private Sub AdminModeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdminModeToolStripMenuItem.Click
@@ -237,6 +238,7 @@ Partial Friend Class frmMain
 
     Private Sub ChangeAdminPasswordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangeAdminPasswordToolStripMenuItem.Click
         frmChangeAdminPassword.ShowDialog()
+        frmChangeAdminPassword.Dispose() 'under Mono an undisposed dialog, or a message box it owns, fails in its finalizer when the program ends
     End Sub
 
     Private Sub frmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

@@ -5,7 +5,7 @@ Public Class frmPassword
 
         Me.PasswordsTableAdapter.Fill(Me.ZenlerexDataSet.Passwords)
 
-        If getMD5Hash(PasswordTextBox.Text) = PasswordsDataGridView.Rows(0).Cells(1).Value Then
+        If getPasswordHash(PasswordTextBox.Text, PasswordsDataGridView.Rows(0).Cells(1).Value) = PasswordsDataGridView.Rows(0).Cells(1).Value Then
             Me.DialogResult = System.Windows.Forms.DialogResult.Yes
             Exit Sub
         Else
@@ -45,6 +45,30 @@ Public Class frmPassword
         Next
 
         Return strResult
+
+    End Function
+
+    'Salted PBKDF2-SHA256 hash (100000 rounds) that fits the 32 characters of the Passwords columns: Base64 of an
+    '8-byte salt and a 16-byte key.
+    'Given the stored hash, the salt is taken from it, so the result equals it for the right password;
+    'an MD5 hex that an older data file holds is compared as MD5.
+    Function getPasswordHash(ByVal password As String, Optional ByVal storedHash As Object = Nothing) As String
+
+        Dim stored As String = If(TypeOf storedHash Is String, storedHash, "")
+        If System.Text.RegularExpressions.Regex.IsMatch(stored, "^[0-9a-f]{32}$") Then Return getMD5Hash(password)
+
+        Dim salt(7) As Byte
+        If stored.Length = 32 Then
+            Array.Copy(Convert.FromBase64String(stored), salt, salt.Length)
+        Else
+            Using rng As New System.Security.Cryptography.RNGCryptoServiceProvider()
+                rng.GetBytes(salt)
+            End Using
+        End If
+
+        Using pbkdf2 As New System.Security.Cryptography.Rfc2898DeriveBytes(password, salt, 100000, System.Security.Cryptography.HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(salt.Concat(pbkdf2.GetBytes(16)).ToArray())
+        End Using
 
     End Function
 

@@ -18,8 +18,8 @@ Public Class frmSetPassword
             Me.DialogResult = Windows.Forms.DialogResult.No
             Me.Close()
         Else
-            SetPasswordDataGridView.Rows(0).Cells(1).Value = frmPassword.getMD5Hash(NewPassword1TextBox.Text)
-            SetPasswordDataGridView.Rows(0).Cells(2).Value = frmPassword.getMD5Hash(NewAdminPassword1TextBox.Text)
+            SetPasswordDataGridView.Rows(0).Cells(1).Value = frmPassword.getPasswordHash(NewPassword1TextBox.Text)
+            SetPasswordDataGridView.Rows(0).Cells(2).Value = frmPassword.getPasswordHash(NewAdminPassword1TextBox.Text)
             Me.Validate()
             Me.PasswordsBindingSource.EndEdit()
             Me.PasswordsTableAdapter.Update(Me.ZenlerexDataSet)

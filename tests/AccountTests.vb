@@ -38,6 +38,20 @@ Public Class AccountTests
         Return {CStr(table.Rows(0)("UPassword")), CStr(table.Rows(0)("APassword"))}
     End Function
 
+    ''' <summary>
+    ''' Checks that both stored hashes are the Base64 of a salt of 8 bytes and the 16-byte PBKDF2-SHA256 key
+    ''' (100000 rounds) of the password under that salt, and that the two salts differ.
+    ''' </summary>
+    Private Shared Sub AssertStoredHashesOf(userPassword As String, adminPassword As String)
+        Dim stored = StoredHashes().Select(Function(h) Convert.FromBase64String(h)).ToArray()
+        For Each pair In {(stored(0), userPassword), (stored(1), adminPassword)}
+            Using pbkdf2 As New Security.Cryptography.Rfc2898DeriveBytes(pair.Item2, pair.Item1.Take(8).ToArray(), 100000, Security.Cryptography.HashAlgorithmName.SHA256)
+                Assert.Equal(pbkdf2.GetBytes(16), pair.Item1.Skip(8))
+            End Using
+        Next
+        Assert.NotEqual(stored(0).Take(8), stored(1).Take(8))
+    End Sub
+
     Private Shared Function Md5Hex(password As String) As String
         Using md5 = Security.Cryptography.MD5.Create()
             Return String.Concat(md5.ComputeHash(Text.Encoding.ASCII.GetBytes(password)).Select(Function(b) b.ToString("x2")))
@@ -71,7 +85,7 @@ Public Class AccountTests
         Fill(final, "NewPassword1TextBox", "userpass1", "NewPassword2TextBox", "userpass1", "NewAdminPassword1TextBox", "adminpass1", "NewAdminPassword2TextBox", "adminpass1")
         Click(final, "SetPasswordOKbtn")
         WaitForForm("frmMain")
-        Assert.Equal({Md5Hex("userpass1"), Md5Hex("adminpass1")}, StoredHashes())
+        AssertStoredHashesOf("userpass1", "adminpass1")
     End Sub
 
     <Fact>
@@ -93,12 +107,18 @@ Public Class AccountTests
         Next
         ' each refusal left the form open for another try; the update closes it
         WaitFor(Function() If(OnUi(main, Function() change.Visible OrElse change.Modal), Nothing, change), 10)
-        Assert.Equal({Md5Hex("newpass12"), Md5Hex("adminpass1")}, StoredHashes())
+        AssertStoredHashesOf("newpass12", "adminpass1")
     End Sub
 
     <Fact>
     Public Sub ChangeAdminPasswordChecksTheOldAdminPasswordAndTheNewOneOpensAdminMode()
         Dim main = StartAndLogIn("userpass1", "adminpass1")
+        ' an older data file holds the admin password as an MD5 hex, which still counts as the old password
+        Dim passwords As New zenlerex.zenlerexDataSet.PasswordsDataTable
+        Dim adapter As New zenlerex.zenlerexDataSetTableAdapters.PasswordsTableAdapter()
+        adapter.Fill(passwords)
+        passwords.Rows(0)("APassword") = Md5Hex("adminpass1")
+        adapter.Update(New DataRow() {passwords.Rows(0)})
         ' the user password is not the admin one
         PickMenu(main, Function(f) f.ChangeAdminPasswordToolStripMenuItem)
         Dim change = WaitForDialog("frmChangeAdminPassword")
@@ -109,7 +129,7 @@ Public Class AccountTests
         Fill(change, "OldPasswordTextBox", "adminpass1", "NewPassword1TextBox", "newadmin12", "NewPassword2TextBox", "newadmin12")
         Click(change, "ChangeAdminPasswordOKbtn")
         Answer("Your Admin Password has been updated", "OK")
-        Assert.Equal({Md5Hex("userpass1"), Md5Hex("newadmin12")}, StoredHashes())
+        AssertStoredHashesOf("userpass1", "newadmin12")
 
         PickMenu(main, Function(f) f.AdminModeToolStripMenuItem)
         Dim admin = WaitForDialog("frmAdminPassword")
