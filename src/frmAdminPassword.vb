@@ -1,6 +1,3 @@
-Imports System.Security
-Imports System.Security.Cryptography
-
 Public Class frmAdminPassword
     Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
         Dim UserLabel = "Emergency"
@@ -23,17 +20,6 @@ Public Class frmAdminPassword
     Private Sub CancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
         Me.DialogResult = Windows.Forms.DialogResult.Cancel
     End Sub
-
-    Function getMD5Hash(ByVal strToHash As String) As String
-        Dim md5Obj As New Security.Cryptography.MD5CryptoServiceProvider
-        Dim bytesToHash() As Byte = System.Text.Encoding.ASCII.GetBytes(strToHash)
-        bytesToHash = md5Obj.ComputeHash(bytesToHash)
-        Dim strResult As String = ""
-        For Each b As Byte In bytesToHash
-            strResult += b.ToString("x2")
-        Next
-        Return strResult
-    End Function
 
     Private Sub frmPassword_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.PasswordsTableAdapter.Fill(Me.ZenlerexDataSet.Passwords)
